@@ -1,0 +1,55 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Directions_GroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents RtxtDirections_View As System.Windows.Forms.RichTextBox
+    Friend WithEvents lblRECIPE_TYPE_View As System.Windows.Forms.Label
+    Friend WithEvents lblCATEGORY_View As System.Windows.Forms.Label
+    Friend WithEvents SERVES_Label As System.Windows.Forms.Label
+    Friend WithEvents lblPREP_TIME_View As System.Windows.Forms.Label
+    Friend WithEvents lblSERVES_View As System.Windows.Forms.Label
+    Friend WithEvents lblRECIPE_TITLE_View As System.Windows.Forms.Label
+    Friend WithEvents RecipePic_PictureBox_View As System.Windows.Forms.PictureBox
+    Friend WithEvents TabRecipeList As System.Windows.Forms.TabPage
+    Friend WithEvents lblRecipeTypesCategory_RecipeListTap As System.Windows.Forms.Label
+    Friend WithEvents BindingNavigator1 As System.Windows.Forms.BindingNavigator
+    Friend WithEvents lblSeekRecipe_TabRecipeList As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtSeekRecipe_TabRecipeList As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents txtCurrentRecord_TabRecipeList As System.Windows.Forms.TextBox
+    Friend WithEvents lblRecordCount_TabRecipeList As System.Windows.Forms.Label
+    Friend WithEvents DataGridView_RecipeList As System.Windows.Forms.DataGridView
+    Friend WithEvents cmdMoveLast_TabRecipeList As System.Windows.Forms.Button
+    Friend WithEvents cmdMoveNext_TabRecipeList As System.Windows.Forms.Button
+    Friend WithEvents cmdMoveFirst_TabRecipeList As System.Windows.Forms.Button
+    Friend WithEvents cmdMovePrevious_TabRecipeList As System.Windows.Forms.Button
+    Friend WithEvents TabUnitOfMeasureConv As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblOutputMeasurement As System.Windows.Forms.Label
+    Friend WithEvents lblInputMeasurement As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents txtOutput As System.Windows.Forms.TextBox
+    Friend WithEvents lblOutput As System.Windows.Forms.Label
+    Friend WithEvents txtInput As System.Windows.Forms.TextBox
+    Friend WithEvents lblInput As System.Windows.Forms.Label
+    Friend WithEvents GroupBox_SelectOutput_VolMeasurement As System.Windows.Forms.GroupBox
+    Friend WithEvents lstOutput As System.Windows.Forms.ListBox
+    Friend WithEvents GroupBox_SelectInput_VolMeasurement As System.Windows.Forms.GroupBox
+    Friend WithEvents lstInput As System.Windows.Forms.ListBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents wbAds As System.Windows.Forms.WebBrowser
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Save_FileMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Email_FileMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Divider1_FileMenu As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintPreview_FileMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Print_FileMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Divider2_FileMenu As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Exit_FileMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Undo_EditMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Redo_EditMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Divider1_EditMenu As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Cut_EditMenu As System.Windows.Forms.ToolStripMenuItem
+End Class

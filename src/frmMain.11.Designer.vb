@@ -1,0 +1,52 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Copy_EditMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Paste_EditMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Delete_EditMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Divider2_EditMenu As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FindRecipeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MeasurementConverterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpTopicsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutRecipeToGoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents Save_Toolbar_Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Email_Toolbar_Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintPreview_Toolbar_Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Print_Toolbar_Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Copy_Toolbar_Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Cut_Toolbar_Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Paste_Toolbar_Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Delete_Toolbar_Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Add_ToolbarButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Edit_ToolbarButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Undo_Toolbar_Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Redo_Toolbar_Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FindRecipe_Toolbar_Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents QuickRecipeToGo_Label_Toolbar As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents QuickRecipeToGo_DropDownButton_Toolbar As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents AllRecipes_ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AppetizersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AllAppetizers_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AfricanAppetizers_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CajunAppetizers_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CaribbeanAppetizers_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChineseAppetizers_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OtherEuropeanAppetizers_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FrenchAppetizers_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GeneralAppetizers_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GreekAppetizers_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GuyaneseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IndianAppetizers_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItalianAppetizers_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JapaneseAppetizers_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtExtraNote7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtExtraNote6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtExtraNote11 As System.Windows.Forms.TextBox
+    Friend WithEvents txtExtraNote5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtExtraNote4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtExtraNote3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtExtraNote2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtExtraNote1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblRecipe_Picture As System.Windows.Forms.Label
+    Friend WithEvents lblComments As System.Windows.Forms.Label
+    Friend WithEvents RtxtComments_Entry As System.Windows.Forms.RichTextBox
+    Friend WithEvents txtPrep_Time_Entry As System.Windows.Forms.TextBox
+    Friend WithEvents txtServes_Entry As System.Windows.Forms.TextBox
+    Friend WithEvents txtRecipe_Title_Entry As System.Windows.Forms.TextBox
+    Friend WithEvents lblPreparation_Time As System.Windows.Forms.Label
+    Friend WithEvents lblServes As System.Windows.Forms.Label
+    Friend WithEvents cboRecipe_Type_Entry As System.Windows.Forms.ComboBox
+    Friend WithEvents lblRecipe_Type As System.Windows.Forms.Label
+    Friend WithEvents lblRecipe_Category As System.Windows.Forms.Label
+    Friend WithEvents cboRecipe_Category_Entry As System.Windows.Forms.ComboBox
+    Friend WithEvents lblRecipe_Title As System.Windows.Forms.Label
+    Friend WithEvents butLoadPicture As System.Windows.Forms.Button
+    Friend WithEvents RecipePic_PictureBox_Entry As System.Windows.Forms.PictureBox
+    Friend WithEvents TabRecipeView As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents RtxtIngredients As System.Windows.Forms.RichTextBox
+    Friend WithEvents txtView_Note22 As System.Windows.Forms.TextBox
+    Friend WithEvents txtView_UOM22 As System.Windows.Forms.TextBox
+    Friend WithEvents txtView_Note21 As System.Windows.Forms.TextBox
+    Friend WithEvents txtView_UOM21 As System.Windows.Forms.TextBox
+    Friend WithEvents txtView_Note16 As System.Windows.Forms.TextBox
+    Friend WithEvents txtView_UOM20 As System.Windows.Forms.TextBox
+    Friend WithEvents txtView_Note20 As System.Windows.Forms.TextBox
+    Friend WithEvents txtView_UOM19 As System.Windows.Forms.TextBox
+    Friend WithEvents txtView_Note1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtView_UOM18 As System.Windows.Forms.TextBox
+    Friend WithEvents txtView_Note19 As System.Windows.Forms.TextBox
+    Friend WithEvents txtView_UOM17 As System.Windows.Forms.TextBox
+    Friend WithEvents txtView_Note2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtView_UOM16 As System.Windows.Forms.TextBox
+    Friend WithEvents txtView_Note18 As System.Windows.Forms.TextBox
+    Friend WithEvents txtView_UOM15 As System.Windows.Forms.TextBox
+End Class
