@@ -78,10 +78,10 @@ Public Class RTG_frmEmailGroceryList
         ' s) timeout expires.
         SmtpMail = New SmtpClient
         With SmtpMail
-            .Host = "mail.cookbookapp.example "
+            .Host = My.Settings.GroceryListSmtpHost
             .UseDefaultCredentials = False
             .Credentials = New System.Net.NetworkCredential("SMTP_USER", "SMTP_PASSWORD")
-            .Port = 26
+            .Port = My.Settings.SmtpPort
             .Timeout = 30000
             .Send(myMailMessage)
         End With

@@ -96,10 +96,10 @@ Public Class frmEmailRecipe
         ' passes. A failure jumps to L1, so the "sent" box only shows after a send that succeeded.
         ss = New Net.Mail.SmtpClient()
         With ss
-            .Host = "mail.cookbook-app.example "
+            .Host = My.Settings.RecipeSmtpHost
             .UseDefaultCredentials = False
             .Credentials = New System.Net.NetworkCredential("YOUR_SMTP_USER", "YOUR_SMTP_PASSWORD")
-            .Port = 26 'Default port 25
+            .Port = My.Settings.SmtpPort 'Default port 25
             .Timeout = 30000
             .Send(m)
         End With
