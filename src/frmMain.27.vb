@@ -309,7 +309,7 @@ Partial Public Class frmMain
         ElseIf lstInput.SelectedIndex = 8 And lstOutput.SelectedIndex = 2 Then
             txtOutput.Text = dblInput * 438.1189     'dag - in³
         ElseIf lstInput.SelectedIndex = 8 And lstOutput.SelectedIndex = 3 Then
-            txtOutput.Text = dblInput * 0.0078125    'dag - lb
+            txtOutput.Text = dblInput * 0.0075059    'dag - lb
         ElseIf lstInput.SelectedIndex = 8 And lstOutput.SelectedIndex = 4 Then
             txtOutput.Text = dblInput * 0.00625  'dag - kg
         ElseIf lstInput.SelectedIndex = 8 And lstOutput.SelectedIndex = 5 Then
