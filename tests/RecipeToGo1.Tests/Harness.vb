@@ -7,7 +7,7 @@ Imports netDumbster.smtp
 
 <SetUpFixture>
 Public Class Harness
-    Public Const DbPort As Integer = 14331
+    Public Shared DbPort As Integer
     Public Shared ReadOnly Messages As New List(Of String)
     Public Shared ReadOnly Answers As New Queue(Of MsgBoxResult)
     ''' <summary>What to do with the next dialog that is not a message box (file, print, preview).</summary>
@@ -23,6 +23,10 @@ Public Class Harness
         Dim work As String = Path.Combine(Path.GetTempPath(), "rtg-tests-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(work)
         Environment.CurrentDirectory = work
+        Dim probe As New TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        DbPort = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
         Dim info As New ProcessStartInfo("dotnet", String.Format("""{0}"" {1} ""{2}"" ""{3}""",
             Path.Combine(Root, "stubs", "bin", "Release", "net10.0", "SqlServerStub.dll"), DbPort, Path.Combine(work, "RecipeToGo.db"),
             Path.Combine(Root, "src", "RecipeToGo.sql"))) With {.UseShellExecute = False}
@@ -97,15 +101,24 @@ Public Class Harness
         Answers.Clear()
     End Sub
 
+    ''' <summary>Runs one statement on the test database.</summary>
+    Public Shared Sub Execute(ByVal sql As String)
+        Using c As New SqlClient.SqlConnection(Global.RecipeToGo1.My.MySettings.Default.RecipeToGoConnectionString), cmd As New SqlClient.SqlCommand(sql, c)
+            c.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
     ''' <summary>Stores a recipe through the program's own TableAdapter and returns its RECIPE_ID.</summary>
     Public Shared Function StoreRecipe(ByVal title As String, ByVal category As String, ByVal type As String,
-                                       ByVal ParamArray ingredients() As String) As Integer
+                                       ByVal favourite As Boolean, ByVal ParamArray ingredients() As String) As Integer
         Dim table As New RecipeToGoDataSet.tblRTG_RECIPE_MAINDataTable
         Dim row As RecipeToGoDataSet.tblRTG_RECIPE_MAINRow = table.NewtblRTG_RECIPE_MAINRow()
         row.RECIPE_TITLE = title
         row.CATEGORY = category
         row.RECIPE_TYPE = type
         row.SERVES = 2
+        row.FAVOURITE = favourite
         For i As Integer = 0 To ingredients.Length - 1
             row("INGREDIENT_" & (i + 1)) = ingredients(i)
             row("QTY_" & (i + 1)) = "1"
