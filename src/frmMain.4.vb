@@ -793,8 +793,11 @@ Partial Public Class frmMain
         Me.cboMyIngredients.Refresh()
 
         ' All 22 boxes are filled from the INGREDIENT_1 column of qryJoinIngredients. When the
-        ' query returns no rows, the loop body never runs. Items.Add appends to whatever the box
-        ' already holds.
+        ' query returns no rows, the loop body never runs. Each box is emptied first, so Items.Add
+        ' lists every ingredient once.
+        For n As Integer = 1 To 22
+            CType(Me.Controls.Find("cboIngredient" & n, True)(0), ComboBox).Items.Clear()
+        Next n
         For i As Integer = 0 To (Me.RecipeToGoDataSet.qryJoinIngredients.Count - 1)
             'Add ingredients to combo boxes
             Me.cboIngredient1.Items.Add(Me.RecipeToGoDataSet.qryJoinIngredients.Rows(i).Item _
