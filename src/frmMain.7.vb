@@ -472,12 +472,12 @@ errHandler:
 
         'Check if there are any favourite recipes
         'Populate current favourite recipes list box
+        Me.QryMyFavouriteRecipesTableAdapter.Fill(Me.RecipeToGoDataSet.qryMyFavouriteRecipes)
         If RecipeToGoDataSet.qryMyFavouriteRecipes.Count > 0 Then
             lstbox_MyFavouriteRecipes.Items.Clear()
             For i = 0 To RecipeToGoDataSet.qryMyFavouriteRecipes.Count - 1
                 lstbox_MyFavouriteRecipes.Items.Add(RecipeToGoDataSet.qryMyFavouriteRecipes.Rows(i)("RECIPE_TITLE"))
             Next
-            Me.QryMyFavouriteRecipesTableAdapter.Fill(Me.RecipeToGoDataSet.qryMyFavouriteRecipes)
         End If
 
 ExitHandler:

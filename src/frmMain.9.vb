@@ -282,6 +282,8 @@ DisplayDataError:
 
         ' The heading uses the " - " form because the category carries a parenthesised qualifier.
         lblRecipeTypesCategory_RecipeListTap.Text = "Oriental (other) - Appetizers"
+        txtCurrentRecord_TabRecipeList.Text = (BindingContext(DataGridView_RecipeList.DataSource).Position + 1).ToString()
+        lblRecordCount_TabRecipeList.Text = "of " & BindingContext(DataGridView_RecipeList.DataSource).Count.ToString()
 
 DisplayDataExit:
         Exit Sub
