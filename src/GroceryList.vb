@@ -144,6 +144,9 @@ ERR_SYS_ERRORS:
         If (Me.PrintDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK) Then
             Me.PrintDocument1.PrinterSettings = Me.PrintDialog1.PrinterSettings
             Me.PrintDocument1.DocumentName = "My Grocery List"
+            ' Mono's print preview leaves its preview controller on the document, so the pages
+            ' would go to the preview again instead of the printer.
+            Me.PrintDocument1.PrintController = New StandardPrintController
             Me.PrintDocument1.Print()
         End If
 EXIT_SUB:

@@ -276,6 +276,9 @@ ErrorHandler:
             If PrintDialog1.ShowDialog = DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
                 PrintDocument1.DocumentName = CType(RecipeToGoDataSet.qryRecipeView.Rows(0).Item("RECIPE_TITLE"), String)
+                ' Mono's print preview leaves its preview controller on the document, so the
+                ' pages would go to the preview again instead of the printer.
+                PrintDocument1.PrintController = New StandardPrintController
                 PrintDocument1.Print()
             End If
         End If
