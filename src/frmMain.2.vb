@@ -1786,6 +1786,7 @@ Partial Public Class frmMain
         '
         Me.RecipePic_PictureBox_Entry.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.RecipePic_PictureBox_Entry.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.TblRecipesBindingSource, "RECIPE_PIC", True))
+        Me.RecipePic_PictureBox_Entry.DataBindings("Image").FormattingEnabled = True
         Me.RecipePic_PictureBox_Entry.Location = New System.Drawing.Point(479, 124)
         Me.RecipePic_PictureBox_Entry.Name = "RecipePic_PictureBox_Entry"
         Me.RecipePic_PictureBox_Entry.Size = New System.Drawing.Size(182, 132)

@@ -353,6 +353,12 @@ errHandler:
         MsgBox(Err.Description)
         Resume ExitHandler
     End Sub
+    Private entryEntered As Boolean
+
+    Private Sub TabRecipeEntry_Leave(sender As Object, e As EventArgs) Handles TabRecipeEntry.Leave
+        entryEntered = False
+    End Sub
+
     ''' <summary>
     ''' Enables the save, undo, redo and delete controls and reloads qryRecipeView for the
     ''' current recipe so the entry tab shows its photo.
@@ -363,6 +369,10 @@ errHandler:
         'Purpose:    Code that runs during the entering event of the recipe entry tab before any other code
 
         On Error GoTo errHandler
+        ' Mono raises Enter again each time focus moves between the page's own controls; only the
+        ' first Enter after the page was left reloads the recipe, so edits in progress are kept.
+        If entryEntered Then Exit Sub
+        entryEntered = True
 
         'Enable save button once we enter this menu
         Save_Toolbar_Button.Enabled = True
