@@ -125,18 +125,28 @@ Public Class EntryTests
         Assert.AreEqual("Greek", Stored(title)!CATEGORY)
     End Sub
 
+    ''' <summary>Adds and saves a recipe through the entry tab, as the program stores it (empty unused slots).</summary>
+    Private Shared Function Saved(ByVal title As String) As frmMain
+        Dim f As frmMain = Add(title)
+        Type(f.cboIngredient1, "leek")
+        Type(f.cboQty1, "2")
+        Type(f.cboIngredient2, "butter")
+        Type(f.cboQty2, "1")
+        f.Save_FileMenu.PerformClick()
+        Return f
+    End Function
+
     <Test>
     Public Sub EditSavesChangesRescalesQuantitiesToServesAndConvertsFractions()
         Dim title As String = NewTitle("Leek Pie")
-        Harness.StoreRecipe(title, "French", "Main Course", False, "leek", "butter")
-        Dim f As frmMain = Harness.ShowMain()
+        Dim f As frmMain = Saved(title)
         View(f, title)
         Click(f.Edit_ToolbarButton)
         Assert.AreSame(f.TabRecipeEntry, f.TabControl1.SelectedTab)
         Assert.AreEqual(title, f.txtRecipe_Title_Entry.Text)
         Type(f.txtServes_Entry, "6")
         f.cboQty2.Focus()
-        Assert.AreEqual({"3", "3"}, {f.cboQty1.Text, f.cboQty2.Text})
+        Assert.AreEqual({"3", "1.5"}, {f.cboQty1.Text, f.cboQty2.Text})
         Type(f.cboQty2, "1/3")
         Type(f.txtRecipe_Title_Entry, title & " Deluxe")
         Assert.AreEqual("0.33", f.cboQty2.Text)
@@ -191,8 +201,7 @@ Public Class EntryTests
     <Test>
     Public Sub ClosingWithUnsavedChangesAsksAndSaves()
         Dim title As String = NewTitle("Fig Jam")
-        Harness.StoreRecipe(title, "General", "Dessert", False, "fig")
-        Dim f As frmMain = Harness.ShowMain()
+        Dim f As frmMain = Saved(title)
         View(f, title)
         f.EditRecipeToolStripMenuItem.PerformClick()
         Type(f.txtPrep_Time_Entry, "1 hour")
@@ -213,15 +222,13 @@ Public Class EntryTests
         box.Select(4, 5)
         f.Cut_EditMenu.PerformClick()
         Assert.AreEqual({"Stir", " well"}, {box.Text, Clipboard.GetText()})
+        f.Undo_EditMenu.PerformClick()
+        Assert.AreEqual("Stir well", box.Text)
+        Click(f.Redo_Toolbar_Button)
+        Assert.AreEqual("Stir", box.Text)
         box.Select(0, 0)
         Click(f.Paste_Toolbar_Button)
-        f.Undo_EditMenu.PerformClick()
-        Click(f.Redo_Toolbar_Button)
-        Assert.AreEqual(" wellStir", box.Text)
-        f.Undo_EditMenu.PerformClick()
-        Assert.AreEqual("Stir", box.Text)
-        Click(f.Redo_Toolbar_Button)
-        Assert.AreEqual(" wellStir", box.Text)
+        Assert.AreEqual(" wellStir", box.Text.TrimEnd()) ' Mono's RichTextBox ends a paste with a line break
         Dim prep As TextBox = f.txtPrep_Time_Entry
         Type(prep, "10 min")
         prep.SelectAll()
@@ -231,5 +238,8 @@ Public Class EntryTests
         Assert.AreEqual("10 min10 min", prep.Text)
         Click(f.Undo_Toolbar_Button)
         Assert.AreEqual("10 min", prep.Text)
+        prep.Select(0, 3)
+        Click(f.Cut_Toolbar_Button)
+        Assert.AreEqual({"min", "10 "}, {prep.Text, Clipboard.GetText()})
     End Sub
 End Class
