@@ -9,7 +9,8 @@ Partial Class frmMain
         Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Me.RecipePic_PictureBox_View.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.TblRecipesBindingSource, "RECIPE_PIC", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, My.Resources.Resources.unavailableRecipePic))
+        Me.RecipePic_PictureBox_View.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.TblRecipesBindingSource, "RECIPE_PIC", True))
+        Me.RecipePic_PictureBox_View.DataBindings("Image").FormattingEnabled = True
         Me.RecipePic_PictureBox_View.Location = New System.Drawing.Point(459, 36)
         Me.RecipePic_PictureBox_View.Name = "RecipePic_PictureBox_View"
         Me.RecipePic_PictureBox_View.Size = New System.Drawing.Size(182, 132)

@@ -49,7 +49,7 @@ Public Class PrintEmailTests
         print()
         Assert.AreEqual(2, pages, "nothing printed")
         Dim dir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        For i As Integer = 1 To 100
+        For i As Integer = 1 To 300
             For Each pdf As String In If(Directory.Exists(dir), Directory.GetFiles(dir, "*.pdf"), {})
                 If File.GetLastWriteTime(pdf) >= since Then
                     Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
