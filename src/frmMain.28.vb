@@ -82,6 +82,10 @@ Err_Handler:
 Show_Form:
         ' The view is refilled before the entry tab opens. This runs on each Add click.
         Me.QryRecipeViewTableAdapter.Fill(Me.RecipeToGoDataSet.qryRecipeView, "")
+        ' Mono's bindings leave their controls as they were when the list empties, so they are cleared here.
+        For Each b As Binding In Me.BindingContext(Me.TblRecipesBindingSource).Bindings
+            CallByName(b.Control, b.PropertyName, CallType.Let, New Object() {Nothing})
+        Next
         newRecSave = True
         Me.TabControl1.SelectedTab = Me.TabRecipeEntry
         Me.txtRecipe_Title_Entry.Focus()

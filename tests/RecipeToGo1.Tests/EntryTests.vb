@@ -64,6 +64,20 @@ Public Class EntryTests
     End Function
 
     <Test>
+    Public Sub AddAfterViewingARecipeOpensTheEntryTabEmpty()
+        Dim title As String = NewTitle("Leek Pie")
+        Harness.StoreRecipe(title, "French", "Soup", True, "leek")
+        Dim f As frmMain = Harness.ShowMain()
+        View(f, title)
+        Assert.AreEqual(title, f.lblRECIPE_TITLE_View.Text)
+        f.AddRecipeToolStripMenuItem.PerformClick()
+        Assert.AreSame(f.TabRecipeEntry, f.TabControl1.SelectedTab)
+        Assert.AreEqual("", f.txtRecipe_Title_Entry.Text)
+        Assert.AreEqual("", f.cboIngredient1.Text)
+        Assert.IsFalse(f.chkBx_AFavourite.Checked)
+    End Sub
+
+    <Test>
     Public Sub AddSavesTheRecipeToTheListViewAndIngredientPickersOnce()
         Dim title As String = NewTitle("Onion Soup"), onion As String = NewTitle("onion")
         Dim f As frmMain = Add(title)
