@@ -220,20 +220,6 @@ Public Class BrowseTests
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
-    <Test, Ignore("Mono 6.8 (Debian 12) never runs xdg-open for Process.Start(url): after its direct start of the address fails it gives up with 'Cannot find the specified file'.")>
-    Public Sub SearchBuyIngredientOnlineOpensTheAddressInTheBrowser()
-        Dim log As String = Path.Combine(Environment.CurrentDirectory, "xdg-open.log")
-        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", log)
-        Dim f As frmMain = Harness.ShowMain()
-        f.cmdSearchBuyIngredient.PerformClick()
-        For i As Integer = 1 To 50
-            If File.Exists(log) Then Exit For
-            Harness.Pump(100)
-        Next
-        CollectionAssert.AreEqual({"http://www.pantry-market.example/App-IngredientSearchBuy.php"}, File.ReadAllLines(log))
-        Assert.IsEmpty(Harness.Messages)
-    End Sub
-
     <Test>
     Public Sub ConversionHelpAndAboutMenusOpenTheirWindows()
         Dim f As frmMain = Harness.ShowMain()
