@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 <TestFixture>
 Public Class BrowseTests
@@ -7,16 +6,6 @@ Public Class BrowseTests
     Public Sub CloseForm()
         Harness.CloseMain()
     End Sub
-
-    ''' <summary>Raises a control's event through its protected OnXxx method, as a user action would.</summary>
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {e})
-        Harness.Pump(50)
-    End Sub
-
-    Private Shared Function Unique(ByVal name As String) As String
-        Return name & " " & Guid.NewGuid().ToString("N")
-    End Function
 
     Private Shared Function GridTitles(ByVal f As frmMain) As List(Of String)
         Return f.DataGridView_RecipeList.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)).ToList()
@@ -36,9 +25,9 @@ Public Class BrowseTests
 
     <Test>
     Public Sub RecipeListMovesThroughRecordsAndSeeksByTitle()
-        Dim title As String = Unique("Zucchini Bread")
+        Dim title As String = Harness.Unique("Zucchini Bread")
         Harness.StoreRecipe(title, "General", "Bread", False, "zucchini")
-        Harness.StoreRecipe(Unique("Apple Pie"), "General", "Dessert", False, "apple")
+        Harness.StoreRecipe(Harness.Unique("Apple Pie"), "General", "Dessert", False, "apple")
         Dim f As frmMain = Harness.ShowMain()
         f.AllRecipes_ToolStripMenuItem3.PerformClick()
         Dim n As Integer = f.DataGridView_RecipeList.Rows.Count
@@ -55,7 +44,7 @@ Public Class BrowseTests
         Assert.AreEqual("2 of " & n, Counter(f))
         Assert.AreEqual(1, f.DataGridView_RecipeList.CurrentRow.Index)
         f.txtCurrentRecord_TabRecipeList.Text = CStr(n)
-        Raise(f.txtCurrentRecord_TabRecipeList, "OnLeave", EventArgs.Empty)
+        Harness.Raise(f.txtCurrentRecord_TabRecipeList, "OnLeave", EventArgs.Empty)
         Assert.AreEqual(n - 1, f.DataGridView_RecipeList.CurrentRow.Index)
 
         f.txtSeekRecipe_TabRecipeList.Text = title.Substring(0, 20)
@@ -65,12 +54,12 @@ Public Class BrowseTests
 
     <Test>
     Public Sub QuickRecipeMenusFilterByTypeOrByCategoryAndType()
-        Dim african As String = Unique("Bean Fritters")
-        Dim oriental As String = Unique("Spring Rolls")
-        Dim soup As String = Unique("Pepper Soup")
+        Dim african As String = Harness.Unique("Bean Fritters")
+        Dim oriental As String = Harness.Unique("Spring Rolls")
+        Dim soup As String = Harness.Unique("Pepper Soup")
         Harness.StoreRecipe(african, "African", "Appetizer", False, "beans")
         Harness.StoreRecipe(oriental, "Oriental (other)", "Appetizer", False, "cabbage")
-        Harness.StoreRecipe(Unique("Dumplings"), "Oriental (other)", "Appetizer", False, "flour")
+        Harness.StoreRecipe(Harness.Unique("Dumplings"), "Oriental (other)", "Appetizer", False, "flour")
         Harness.StoreRecipe(soup, "African", "Soup", False, "pepper")
         Dim f As frmMain = Harness.ShowMain()
 
@@ -95,13 +84,13 @@ Public Class BrowseTests
     <Test>
     Public Sub ClickedTitleShowsOnViewTabAndBecomesALatestRecipeLink()
         File.WriteAllText("latestRecipes.txt", "")
-        Dim title As String = Unique("Pancakes")
+        Dim title As String = Harness.Unique("Pancakes")
         Dim id As Integer = Harness.StoreRecipe(title, "North American", "Breakfast", False, "Flour", "Milk")
         Harness.Execute("UPDATE tblRTG_RECIPE_MAIN SET QTY_1 = '0.5', QTY_2 = '1.5', SERVES = 4 WHERE RECIPE_ID = " & id)
         Dim f As frmMain = Harness.ShowMain()
         f.AllRecipes_ToolStripMenuItem3.PerformClick()
         Dim row As Integer = GridTitles(f).IndexOf(title)
-        Raise(f.DataGridView_RecipeList, "OnCellContentClick", New DataGridViewCellEventArgs(1, row))
+        Harness.Raise(f.DataGridView_RecipeList, "OnCellContentClick", New DataGridViewCellEventArgs(1, row))
         Assert.AreSame(f.TabRecipeView, f.TabControl1.SelectedTab)
         Assert.AreEqual(title, f.lblRECIPE_TITLE_View.Text)
         Assert.AreEqual("1/2", f.txtView_Qty1.Text)
@@ -114,7 +103,7 @@ Public Class BrowseTests
         Harness.CloseMain()
         f = Harness.ShowMain()
         Assert.AreEqual(title, f.Linklbl_LatestRecipe1.Text)
-        Raise(f.Linklbl_LatestRecipe1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.Linklbl_LatestRecipe1.Links(0)))
+        Harness.Raise(f.Linklbl_LatestRecipe1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.Linklbl_LatestRecipe1.Links(0)))
         Assert.AreSame(f.TabRecipeView, f.TabControl1.SelectedTab)
         Assert.AreEqual(title, f.lblRECIPE_TITLE_View.Text)
         Assert.AreEqual("1/2", f.txtView_Qty1.Text)
@@ -123,7 +112,7 @@ Public Class BrowseTests
 
     <Test>
     Public Sub LatestRecipesFileKeepsTheFiveNewestWithoutRepeats()
-        Dim titles As String() = Enumerable.Range(0, 6).Select(Function(i) Unique("Stew " & i)).ToArray()
+        Dim titles As String() = Enumerable.Range(0, 6).Select(Function(i) Harness.Unique("Stew " & i)).ToArray()
         For Each t As String In titles
             Harness.StoreRecipe(t, "General", "Main", False, "beef")
         Next
@@ -131,7 +120,7 @@ Public Class BrowseTests
         Dim f As frmMain = Harness.ShowMain()
         f.AllRecipes_ToolStripMenuItem3.PerformClick()
         For Each t As String In {titles(0), titles(2)}
-            Raise(f.DataGridView_RecipeList, "OnCellContentClick", New DataGridViewCellEventArgs(1, GridTitles(f).IndexOf(t)))
+            Harness.Raise(f.DataGridView_RecipeList, "OnCellContentClick", New DataGridViewCellEventArgs(1, GridTitles(f).IndexOf(t)))
             f.TabControl1.SelectedTab = f.TabRecipeList
             Harness.Pump(50)
         Next
@@ -141,9 +130,9 @@ Public Class BrowseTests
 
     <Test>
     Public Sub FavouritesListIncludesOneMarkedAfterStartAndOpensIt()
-        Dim title As String = Unique("Lemon Cake")
+        Dim title As String = Harness.Unique("Lemon Cake")
         Dim id As Integer = Harness.StoreRecipe(title, "General", "Pastry/Cake", False, "lemon")
-        Harness.StoreRecipe(Unique("Fig Cake"), "General", "Pastry/Cake", True, "fig")
+        Harness.StoreRecipe(Harness.Unique("Fig Cake"), "General", "Pastry/Cake", True, "fig")
         Dim f As frmMain = Harness.ShowMain()
         Assert.That(f.lstbox_MyFavouriteRecipes.Items, Has.No.Member(title))
         Harness.Execute("UPDATE tblRTG_RECIPE_MAIN SET FAVOURITE = 1 WHERE RECIPE_ID = " & id)
@@ -153,7 +142,7 @@ Public Class BrowseTests
         Harness.Pump(50)
         Assert.That(f.lstbox_MyFavouriteRecipes.Items, Has.Member(title))
         f.lstbox_MyFavouriteRecipes.SelectedItem = title
-        Raise(f.lstbox_MyFavouriteRecipes, "OnClick", EventArgs.Empty)
+        Harness.Raise(f.lstbox_MyFavouriteRecipes, "OnClick", EventArgs.Empty)
         Assert.AreSame(f.TabRecipeView, f.TabControl1.SelectedTab)
         Assert.AreEqual(title, f.lblRECIPE_TITLE_View.Text)
         Assert.IsEmpty(Harness.Messages)
@@ -163,11 +152,11 @@ Public Class BrowseTests
     Public Sub MyIngredientsFindRecipesUsingAnyOfThem()
         Dim a As String = "okra" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim b As String = "yam" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Dim first As String = Unique("Gumbo")
-        Dim second As String = Unique("Yam Fries")
+        Dim first As String = Harness.Unique("Gumbo")
+        Dim second As String = Harness.Unique("Yam Fries")
         Harness.StoreRecipe(first, "Cajun", "Soup", False, a, "rice")
         Harness.StoreRecipe(second, "African", "Side Dish", False, "salt", b)
-        Harness.StoreRecipe(Unique("Plain Rice"), "General", "Side Dish", False, "rice")
+        Harness.StoreRecipe(Harness.Unique("Plain Rice"), "General", "Side Dish", False, "rice")
         Dim f As frmMain = Harness.ShowMain()
         For Each ingredient As String In {a, b, a, "rice"}
             f.cboMyIngredients.Text = ingredient
@@ -175,13 +164,13 @@ Public Class BrowseTests
         Next
         CollectionAssert.AreEqual({a, b, "rice"}, f.lstbx_MyIngredients.Items)
         f.lstbx_MyIngredients.SelectedIndex = 2
-        Raise(f.lstbx_MyIngredients, "OnDoubleClick", EventArgs.Empty)
+        Harness.Raise(f.lstbx_MyIngredients, "OnDoubleClick", EventArgs.Empty)
         CollectionAssert.AreEqual({a, b}, f.lstbx_MyIngredients.Items)
         f.cmdRetrieveRecipes.PerformClick()
         CollectionAssert.AreEquivalent({first, second}, f.lstbox_ReturnedRecipes.Items)
         Assert.AreEqual("Returned Available Recipes: 2", f.GroupBox_ReturnedRecipes.Text)
         f.lstbox_ReturnedRecipes.SelectedItem = second
-        Raise(f.lstbox_ReturnedRecipes, "OnClick", EventArgs.Empty)
+        Harness.Raise(f.lstbox_ReturnedRecipes, "OnClick", EventArgs.Empty)
         Assert.AreSame(f.TabRecipeView, f.TabControl1.SelectedTab)
         Assert.AreEqual(second, f.lblRECIPE_TITLE_View.Text)
         f.TabControl1.SelectedTab = f.TabHome
@@ -193,16 +182,12 @@ Public Class BrowseTests
     <Test>
     Public Sub IngredientPictureIsLoadedSavedAndShownWhenPickedAgain()
         Dim ingredient As String = "kale" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Harness.StoreRecipe(Unique("Kale Salad"), "General", "Salad", False, ingredient)
+        Harness.StoreRecipe(Harness.Unique("Kale Salad"), "General", "Salad", False, ingredient)
         Dim picture As String = PngFile(7, 5)
         Dim f As frmMain = Harness.ShowMain()
         f.cboMyIngredients.Text = ingredient
         Assert.IsTrue(f.butLoadIngredientPic.Enabled)
-        Harness.DialogAction = Sub(d)
-                                   Dim box As Control = AllControls(d).Last(Function(c) c.GetType() Is GetType(ComboBox))
-                                   box.Text = picture
-                                   d.BeginInvoke(New Action(AddressOf CType(d.AcceptButton, Button).PerformClick))
-                               End Sub
+        Harness.AnswerFileDialog(f.OpenFileDialog2, picture)
         f.butLoadIngredientPic.PerformClick()
         Assert.AreEqual(New Drawing.Size(7, 5), f.IngredientPic_PictureBox_Entry.Image.Size)
         f.cmdSaveIngredient_Pic.PerformClick()
@@ -215,10 +200,6 @@ Public Class BrowseTests
         Assert.AreEqual(New Drawing.Size(7, 5), f.IngredientPic_PictureBox_Entry.Image.Size)
         Assert.IsEmpty(Harness.Messages)
     End Sub
-
-    Private Shared Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
-        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
-    End Function
 
     <Test>
     Public Sub ConversionHelpAndAboutMenusOpenTheirWindows()

@@ -1,5 +1,4 @@
 Imports System.Drawing
-Imports System.Reflection
 
 ' The entry side of the main form: add, edit, delete, picture, close-save and the edit commands.
 <TestFixture>
@@ -9,15 +8,11 @@ Public Class EntryTests
         Harness.CloseMain()
     End Sub
 
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
-    End Sub
-
     ''' <summary>A mouse click on a toolbar button (PerformClick does not raise ToolStrip.ItemClicked under Mono).</summary>
     Private Shared Sub Click(ByVal item As ToolStripItem)
         Dim e As New MouseEventArgs(MouseButtons.Left, 1, item.Bounds.X + 4, item.Bounds.Y + 4, 0)
         For Each m As String In {"OnMouseMove", "OnMouseDown", "OnMouseUp"}
-            Raise(item.Owner, m, e)
+            Harness.Raise(item.Owner, m, e)
         Next
     End Sub
 
@@ -26,7 +21,7 @@ Public Class EntryTests
         box.Focus()
         Harness.Pump(20)
         box.Text = text
-        Raise(box, "OnKeyPress", New KeyPressEventArgs((text & " ")(0)))
+        Harness.Raise(box, "OnKeyPress", New KeyPressEventArgs((text & " ")(0)))
     End Sub
 
     ''' <summary>Clicks the recipe's title in the Recipe List grid, which opens it on the View tab.</summary>
@@ -34,7 +29,7 @@ Public Class EntryTests
         f.TabControl1.SelectedTab = f.TabRecipeList
         Dim row As DataGridViewRow = f.DataGridView_RecipeList.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = title)
         f.DataGridView_RecipeList.CurrentCell = row.Cells(1)
-        Raise(f.DataGridView_RecipeList, "OnCellContentClick", New DataGridViewCellEventArgs(1, row.Index))
+        Harness.Raise(f.DataGridView_RecipeList, "OnCellContentClick", New DataGridViewCellEventArgs(1, row.Index))
         Harness.Pump(100)
     End Sub
 
@@ -46,10 +41,6 @@ Public Class EntryTests
             a.Fill(t)
         End Using
         Return If(t.Rows.Count = 0, Nothing, t.Rows(0))
-    End Function
-
-    Private Shared Function NewTitle(ByVal name As String) As String
-        Return name & " " & Guid.NewGuid().ToString("N")
     End Function
 
     ''' <summary>Opens the entry tab for a new recipe (toolbar Add) and fills the required fields.</summary>
@@ -65,7 +56,7 @@ Public Class EntryTests
 
     <Test>
     Public Sub AddAfterViewingARecipeOpensTheEntryTabEmpty()
-        Dim title As String = NewTitle("Leek Pie")
+        Dim title As String = Harness.Unique("Leek Pie")
         Harness.StoreRecipe(title, "French", "Soup", True, "leek")
         Dim f As frmMain = Harness.ShowMain()
         View(f, title)
@@ -79,7 +70,7 @@ Public Class EntryTests
 
     <Test>
     Public Sub AddSavesTheRecipeToTheListViewAndIngredientPickersOnce()
-        Dim title As String = NewTitle("Onion Soup"), onion As String = NewTitle("onion")
+        Dim title As String = Harness.Unique("Onion Soup"), onion As String = Harness.Unique("onion")
         Dim f As frmMain = Add(title)
         Assert.AreSame(f.TabRecipeEntry, f.TabControl1.SelectedTab)
         Type(f.txtPrep_Time_Entry, "40 min")
@@ -111,9 +102,9 @@ Public Class EntryTests
 
     <Test>
     Public Sub SaveRefusesMissingFieldsUnlistedChoicesBadQuantitiesAndTakenTitles()
-        Dim taken As String = NewTitle("Taken")
+        Dim taken As String = Harness.Unique("Taken")
         Harness.StoreRecipe(taken, "French", "Soup/Stock", False)
-        Dim title As String = NewTitle("Refused")
+        Dim title As String = Harness.Unique("Refused")
         Dim f As frmMain = Harness.ShowMain()
         f.AddRecipeToolStripMenuItem.PerformClick()
         Dim refuse = Sub(change As Action, message As String)
@@ -152,7 +143,7 @@ Public Class EntryTests
 
     <Test>
     Public Sub EditSavesChangesRescalesQuantitiesToServesAndConvertsFractions()
-        Dim title As String = NewTitle("Leek Pie")
+        Dim title As String = Harness.Unique("Leek Pie")
         Dim f As frmMain = Saved(title)
         View(f, title)
         Click(f.Edit_ToolbarButton)
@@ -173,7 +164,7 @@ Public Class EntryTests
 
     <Test>
     Public Sub DeleteRemovesTheViewedRecipeOnlyAfterYes()
-        Dim title As String = NewTitle("Bean Stew")
+        Dim title As String = Harness.Unique("Bean Stew")
         Harness.StoreRecipe(title, "General", "Main Course", False, "bean")
         Dim f As frmMain = Harness.ShowMain()
         View(f, title)
@@ -190,17 +181,14 @@ Public Class EntryTests
 
     <Test>
     Public Sub LoadedPictureIsSavedWithTheRecipeAndShownOnTheViewTab()
-        Dim file As String = IO.Path.GetFullPath(NewTitle("dish") & ".png")
+        Dim file As String = IO.Path.GetFullPath(Harness.Unique("dish") & ".png")
         Using b As New Bitmap(12, 8)
             b.SetPixel(3, 2, Color.Red)
             b.Save(file, Imaging.ImageFormat.Png)
         End Using
-        Dim title As String = NewTitle("Picture Pie")
+        Dim title As String = Harness.Unique("Picture Pie")
         Dim f As frmMain = Add(title)
-        Harness.DialogAction = Sub(d)
-                                   d.Controls.OfType(Of ComboBox).First(Function(c) c.Text = f.OpenFileDialog1.FileName).Text = file
-                                   d.BeginInvoke(New MethodInvoker(AddressOf d.Controls.OfType(Of Button).First(Function(c) c.Text = "Open").PerformClick))
-                               End Sub
+        Harness.AnswerFileDialog(f.OpenFileDialog1, file)
         f.butLoadPicture.PerformClick()
         Assert.AreEqual(New Size(12, 8), f.RecipePic_PictureBox_Entry.Image.Size)
         f.Save_FileMenu.PerformClick()
@@ -214,7 +202,7 @@ Public Class EntryTests
 
     <Test>
     Public Sub ClosingWithUnsavedChangesAsksAndSaves()
-        Dim title As String = NewTitle("Fig Jam")
+        Dim title As String = Harness.Unique("Fig Jam")
         Dim f As frmMain = Saved(title)
         View(f, title)
         f.EditRecipeToolStripMenuItem.PerformClick()
@@ -227,7 +215,7 @@ Public Class EntryTests
 
     <Test>
     Public Sub UndoRedoCutCopyPasteActOnTheFocusedEntryField()
-        Dim f As frmMain = Add(NewTitle("Commands"))
+        Dim f As frmMain = Add(Harness.Unique("Commands"))
         Dim box As RichTextBox = f.RtxtDirections_Entry
         Type(box, "Stir well")
         box.Select(0, 4)

@@ -74,6 +74,24 @@ Public Class Harness
         Next
     End Sub
 
+    ''' <summary>Raises a control's event through its protected OnXxx method, as a user action does.</summary>
+    Public Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {e})
+        Pump(50)
+    End Sub
+
+    ''' <summary>Answers the next file dialog with this file: its file-name box, then its accept button.</summary>
+    Public Shared Sub AnswerFileDialog(ByVal dialog As FileDialog, ByVal file As String)
+        DialogAction = Sub(d)
+                           d.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = dialog.FileName).Text = file
+                           d.BeginInvoke(New MethodInvoker(AddressOf CType(d.AcceptButton, Button).PerformClick))
+                       End Sub
+    End Sub
+
+    Public Shared Function Unique(ByVal name As String) As String
+        Return name & " " & Guid.NewGuid().ToString("N")
+    End Function
+
     ''' <summary>Runs the message loop for a while.</summary>
     Public Shared Sub Pump(Optional ByVal ms As Integer = 200)
         Dim until As Date = Now.AddMilliseconds(ms)

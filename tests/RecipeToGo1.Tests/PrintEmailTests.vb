@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports netDumbster.smtp
 
 <TestFixture>
@@ -15,15 +14,10 @@ Public Class PrintEmailTests
         Harness.CloseMain()
     End Sub
 
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
-        Harness.Pump(100)
-    End Sub
-
     ''' <summary>Clicks the cell of the row with the given title (column 1) as a user does.</summary>
     Private Shared Sub ClickCell(ByVal grid As DataGridView, ByVal title As String, ByVal column As Integer)
         Dim row As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = title)
-        Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(column, row.Index))
+        Harness.Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(column, row.Index))
     End Sub
 
     ''' <summary>Shows the main form with a stored recipe on its View tab.</summary>
@@ -79,7 +73,7 @@ Public Class PrintEmailTests
         Dim f As frmMain = ViewRecipe(title)
         ' Mono's ToolStripButton.PerformClick does not raise ItemClicked on its ToolStrip as a mouse click does.
         Dim text As String = PreviewAndPrint(f.PrintDocument1,
-            Sub() Raise(f.ToolStrip1, "OnItemClicked", New ToolStripItemClickedEventArgs(f.PrintPreview_Toolbar_Button)),
+            Sub() Harness.Raise(f.ToolStrip1, "OnItemClicked", New ToolStripItemClickedEventArgs(f.PrintPreview_Toolbar_Button)),
             Sub() f.Print_FileMenu.PerformClick(), title)
         Assert.IsEmpty(Harness.Messages)
         StringAssert.Contains("1 cup green peas", text)
@@ -198,7 +192,7 @@ Public Class PrintEmailTests
         Next
         Assert.AreEqual({soup, other, salad}, g.lstBoxRecipeList.Items)
         g.lstBoxRecipeList.SelectedItem = other
-        Raise(g.lstBoxRecipeList, "OnDoubleClick", EventArgs.Empty)
+        Harness.Raise(g.lstBoxRecipeList, "OnDoubleClick", EventArgs.Empty)
         Assert.AreEqual({soup, salad}, g.lstBoxRecipeList.Items)
         g.cmdReturnGroceryList.PerformClick()
         Assert.AreEqual("black beans   1   cup" & vbNewLine & "onion   1   cup" & vbNewLine & "eggs   1   cup" & vbNewLine, g.RtxtGroceryList.Text)
