@@ -36,8 +36,10 @@ if [ "${1:-}" = test ]; then
   dotnet build tests/RecipeToGo1.Tests/RecipeToGo1.Tests.vbproj -nologo -v q
   nunit="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/nunit.consolerunner/3.16.3/tools/nunit3-console.exe"
   set +e
-  mono "$nunit" tests/RecipeToGo1.Tests/bin/Debug/net48/RecipeToGo1.Tests.dll --inprocess --workers=0 --noresult | tee /tmp/rtg-tests.log
+  # A stuck run (a dialog left open, a deadlock) ends after ten minutes, with its whole process group.
+  timeout -k 10 600 mono "$nunit" tests/RecipeToGo1.Tests/bin/Debug/net48/RecipeToGo1.Tests.dll --inprocess --workers=0 --noresult | tee /tmp/rtg-tests.log
   rc=${PIPESTATUS[0]}
+  if [ "$rc" = 124 ] || [ "$rc" = 137 ]; then echo "The tests timed out after 600 s."; fi
   sed -n 's/.*Test Count: [0-9]*, Passed: \([0-9]*\), Failed: \([0-9]*\).*/\1 passed, \2 failed/p' /tmp/rtg-tests.log
   exit "$rc"
 fi

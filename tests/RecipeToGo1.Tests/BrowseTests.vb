@@ -16,7 +16,7 @@ Public Class BrowseTests
     End Function
 
     Private Shared Function PngFile(ByVal width As Integer, ByVal height As Integer) As String
-        Dim file As String = Path.Combine(Environment.CurrentDirectory, Guid.NewGuid().ToString("N") & ".png")
+        Dim file As String = Path.Combine(Harness.Pictures, Guid.NewGuid().ToString("N") & ".png")
         Using b As New Drawing.Bitmap(width, height)
             b.Save(file, Drawing.Imaging.ImageFormat.Png)
         End Using

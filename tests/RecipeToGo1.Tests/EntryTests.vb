@@ -181,7 +181,7 @@ Public Class EntryTests
 
     <Test>
     Public Sub LoadedPictureIsSavedWithTheRecipeAndShownOnTheViewTab()
-        Dim file As String = IO.Path.GetFullPath(Harness.Unique("dish") & ".png")
+        Dim file As String = IO.Path.Combine(Harness.Pictures, Harness.Unique("dish") & ".png")
         Using b As New Bitmap(12, 8)
             b.SetPixel(3, 2, Color.Red)
             b.Save(file, Imaging.ImageFormat.Png)

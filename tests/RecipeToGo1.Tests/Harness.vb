@@ -14,6 +14,9 @@ Public Class Harness
     Public Shared DialogAction As Action(Of Form)
     Public Shared Smtp As SimpleSmtpServer
     Public Shared Root As String
+    ''' <summary>The folder the tests' picture files go in; file dialogs open on another, empty one.</summary>
+    Public Shared Pictures As String
+    Private Shared noImages As String
     Private Shared server As Process
     Private Shared WithEvents boxTimer As New Timer With {.Interval = 50}
 
@@ -23,6 +26,8 @@ Public Class Harness
         Dim work As String = Path.Combine(Path.GetTempPath(), "rtg-tests-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(work)
         Environment.CurrentDirectory = work
+        Pictures = Directory.CreateDirectory(Path.Combine(work, "pictures")).FullName
+        noImages = Directory.CreateDirectory(Path.Combine(work, "no-images")).FullName
         Dim probe As New TcpListener(Net.IPAddress.Loopback, 0)
         probe.Start()
         DbPort = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
@@ -80,8 +85,11 @@ Public Class Harness
         Pump(50)
     End Sub
 
-    ''' <summary>Answers the next file dialog with this file: its file-name box, then its accept button.</summary>
+    ''' <summary>Answers the next file dialog with this file: its file-name box, then its accept button.
+    ''' The dialog opens on a folder with no images: Mono's dialog makes thumbnails of the images in the
+    ''' folder it lists, and an Open clicked while it does so deadlocks it.</summary>
     Public Shared Sub AnswerFileDialog(ByVal dialog As FileDialog, ByVal file As String)
+        dialog.InitialDirectory = noImages
         DialogAction = Sub(d)
                            d.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = dialog.FileName).Text = file
                            d.BeginInvoke(New MethodInvoker(AddressOf CType(d.AcceptButton, Button).PerformClick))
