@@ -21,7 +21,7 @@ pgrep -x cupsd >/dev/null || cupsd
 for _ in $(seq 50); do lpstat -r >/dev/null 2>&1 && break; sleep 0.2; done
 lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
 lpoptions -d PDF >/dev/null
-# The web browser stand-in (stubs/xdg-open) comes first on PATH.
+# The web browser stand-in (stubs/http:/…, named after the address it stands for) comes first on PATH.
 export PATH="$here/stubs:$PATH"
 pids=()
 trap 'kill ${pids[@]+"${pids[@]}"} 2>/dev/null || true' EXIT

@@ -202,6 +202,20 @@ Public Class BrowseTests
     End Sub
 
     <Test>
+    Public Sub SearchBuyIngredientOnlineOpensTheAddressInTheBrowser()
+        Dim log As String = Path.Combine(Environment.CurrentDirectory, "xdg-open.log")
+        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", log)
+        Dim f As frmMain = Harness.ShowMain()
+        f.cmdSearchBuyIngredient.PerformClick()
+        For i As Integer = 1 To 50
+            If File.Exists(log) Then Exit For
+            Harness.Pump(100)
+        Next
+        CollectionAssert.AreEqual({"http://www.pantry-market.example/App-IngredientSearchBuy.php"}, File.ReadAllLines(log))
+        Assert.IsEmpty(Harness.Messages)
+    End Sub
+
+    <Test>
     Public Sub ConversionHelpAndAboutMenusOpenTheirWindows()
         Dim f As frmMain = Harness.ShowMain()
         f.MeasurementConverterToolStripMenuItem.PerformClick()
