@@ -19,11 +19,13 @@ ERR_SYS_ERRORS:
         Dim SearchString As String
         ' Only leading spaces are trimmed, so trailing spaces stay part of the search prefix.
         SearchString = CType(sender, ToolStripTextBox).Text.TrimStart
-        If SearchString IsNot String.Empty Then
+        If SearchString <> String.Empty Then
             ' Doubling each single quote keeps a title with an apostrophe inside the filter's
             ' quoted literal, and the trailing % makes this a prefix match: Mom's becomes
             ' RECIPE_TITLE like 'Mom''s%'.
-            Me.DataGridView_RecipeList.DataSource.Filter = "RECIPE_TITLE like " + "'" + Replace(SearchString, "'", "''") + "%'"
+            Me.DataGridView_RecipeList.DataSource.Filter = "RECIPE_TITLE like " + "'" + Replace(EscapeLikeWildcards(SearchString), "'", "''") + "%'"
+        Else
+            Me.DataGridView_RecipeList.DataSource.Filter = String.Empty
         End If
 EXIT_SUB:
         Exit Sub
@@ -31,6 +33,18 @@ ERR_SYS_ERRORS:
         MsgBox(Err.Description)
         Resume EXIT_SUB
     End Sub
+    Private Function EscapeLikeWildcards(ByVal value As String) As String
+        Dim sb As New System.Text.StringBuilder
+        For Each c As Char In value
+            Select Case c
+                Case "*"c, "%"c, "["c, "]"c
+                    sb.Append("[").Append(c).Append("]")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString
+    End Function
     Private Sub cmdReturnGroceryList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReturnGroceryList.Click
         On Error GoTo ERR_SYS_ERRORS
         Dim RecipeListItem As Integer
@@ -125,6 +139,11 @@ ERR_SYS_ERRORS:
         e.Graphics.DrawString(Me.RtxtGroceryList.Text, printFont, Brushes.Black, 25, 100, StrFmt)
         e.HasMorePages = False
 EXIT_SUB:
+        If StrFmt IsNot Nothing Then StrFmt.Dispose()
+        If bigbFont IsNot Nothing Then bigbFont.Dispose()
+        If bFont IsNot Nothing Then bFont.Dispose()
+        If printFont IsNot Nothing Then printFont.Dispose()
+        If sFont IsNot Nothing Then sFont.Dispose()
         Exit Sub
 ERR_SYS_ERRORS:
         MsgBox(Err.Description)
