@@ -45,7 +45,7 @@ Public Class RTG_frmEmailGroceryList
         If cboFrom.Text = "" Then
             MsgBox("You must enter a From email address.", vbExclamation, recipetogoMsgBox)
             cboFrom.Focus()
-            Exit Sub
+            GoTo ExitHere
         Else
             myMailMessage.From = New MailAddress(cboFrom.Text)
         End If
@@ -53,7 +53,7 @@ Public Class RTG_frmEmailGroceryList
         If cboTo.Text = "" Then
             MsgBox("You must enter a To email address.", vbExclamation, recipetogoMsgBox)
             cboTo.Focus()
-            Exit Sub
+            GoTo ExitHere
         Else
             myMailMessage.To.Add(New MailAddress(cboTo.Text))
         End If
@@ -87,8 +87,9 @@ Public Class RTG_frmEmailGroceryList
         End With
         ' Reached only if Send returned without throwing.
         MsgBox("Grocery list email sent.", vbInformation, recipetogoMsgBox)
-        myMailMessage.Dispose()
 ExitHere:
+        If Not SmtpMail Is Nothing Then SmtpMail.Dispose()
+        myMailMessage.Dispose()
         Exit Sub
 
 ' Any failure in the handler ends it with the error text shown; nothing is retried.
