@@ -60,7 +60,7 @@ Public Class frmEmailRecipe
                  "<tr><td colspan=4 align=center><h2><u>" & frmMain.lblRECIPE_TITLE_View.Text & "</u></h2></td></tr>" &
                  "<tr><td bgcolor=#FFBB77><b>Recipe Category:</b></td><td bgcolor=#FFBB77><b>Recipe Type:</b></td><td bgcolor=#FFBB77><b>Serves:</b></td><td bgcolor=#FFBB77><b>Prep./Cook Time:</b></td></tr>" &
                  "<tr><td><font size=3>" & frmMain.lblCATEGORY_View.Text & "</font></td><td><font size=3>" & frmMain.lblRECIPE_TYPE_View.Text & "</font></td><td align=center><font size=3>" & frmMain.lblSERVES_View.Text & "</font></td><td align=center><font size=3>" & frmMain.lblPREP_TIME_View.Text & "</font></td></tr>" &
-                 "<tr><td bgcolor=#FFBB77><b>Comments:</b></td><td></td><td></td><td></td><tr>" &
+                 "<tr><td bgcolor=#FFBB77><b>Comments:</b></td><td></td><td></td><td></td></tr>" &
                  "<tr><td colspan=4 bgcolor=#EFEFEF><font size=3>" & frmMain.RtxtComments_View.Text & "</font></td></tr>" &
                  "<tr><td bgcolor=#FFBB77><b>Ingredients:</b></td><td></td><td bgcolor=#FFBB77><b>Directions:</b></td><td></td></tr>" &
                  "<tr><td width=200 valign=top colspan=2 bgcolor=#EFEFEF><font size=3>" &
@@ -104,8 +104,9 @@ Public Class frmEmailRecipe
             .Send(m)
         End With
         MsgBox("Recipe email sent.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, recipetogoMsgBox)
-        m.Dispose()
 L0:
+        If ss IsNot Nothing Then ss.Dispose()
+        m.Dispose()
         Exit Sub
 L1:
         MsgBox(Err.Description)
@@ -188,7 +189,7 @@ L1:
             Me.cboFrom.Focus()
         Else
             ' MsgBox returns a MsgBoxResult, stored here as its number and compared with vbYes.
-            A = MsgBox("Are you sure you want to delete email address?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, recipetogoMsgBox)
+            A = MsgBox("Are you sure you want to delete email address?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, recipetogoMsgBox)
             If A = vbYes Then
                 ' Delete only marks the row. Update removes it from the database and then from the
                 ' table, so the refresh loop below no longer counts it.
@@ -251,7 +252,7 @@ L1:
             MsgBox("There is no saved email address to delete.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, recipetogoMsgBox)
             Me.cboTo.Focus()
         Else
-            A = MsgBox("Are you sure you want to delete email address?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, recipetogoMsgBox)
+            A = MsgBox("Are you sure you want to delete email address?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, recipetogoMsgBox)
             If A = vbYes Then
                 delTo.Delete()
                 Me.RTG_ToEmailsTableAdapter.Update(delTo)
