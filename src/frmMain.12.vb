@@ -352,11 +352,12 @@ ErrorHandler:
         myrow = Me.RecipeToGoDataSet.tblRTG_RECIPE_MAIN.FindByRECIPE_ID( _
             Me.DataGridView_RecipeList.CurrentRow.Cells(0).Value)
 
-        ' Both lookups run before any tab check. qryRecipeView must therefore hold at least one
-        ' row even when deleting from the list tab, or Rows.Item(0) raises an error and no
-        ' deletion happens.
-        myrow0 = Me.RecipeToGoDataSet.tblRTG_RECIPE_MAIN.FindByRECIPE_ID( _
-            Me.RecipeToGoDataSet.qryRecipeView.Rows.Item(0).Item("RECIPE_ID"))
+        ' Both lookups run before any tab check. The second one runs only when qryRecipeView
+        ' holds a row; otherwise myrow0 stays Nothing.
+        If Me.RecipeToGoDataSet.qryRecipeView.Rows.Count > 0 Then
+            myrow0 = Me.RecipeToGoDataSet.tblRTG_RECIPE_MAIN.FindByRECIPE_ID( _
+                Me.RecipeToGoDataSet.qryRecipeView.Rows.Item(0).Item("RECIPE_ID"))
+        End If
 
         ' Each branch ends by selecting TabRecipeList, so the later tab checks fail and at most
         ' one recipe is deleted per click. Changing the final tab assignment in a branch would let
@@ -579,10 +580,10 @@ ErrorHandler:
     Private Sub txtCurrentRecord_TabRecipeList_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCurrentRecord_TabRecipeList.KeyDown
         On Error GoTo ErrorHandler
 
-        ' Enter performs no jump itself. The jump happens only in the Leave handler, when focus
-        ' moves off the box.
+        ' Enter runs the same jump as the Leave handler, which also runs when focus moves off
+        ' the box.
         If e.KeyValue = Keys.Enter Then
-            lblRecordCount_TabRecipeList.Focus()
+            txtCurrentRecord_TabRecipeList_Leave(sender, EventArgs.Empty)
         End If
 
 ErrorHandlerExit:
