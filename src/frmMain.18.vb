@@ -147,7 +147,7 @@ ErrorHandler:
                 Dim ms As New MemoryStream()
 
                 IngredientPic_PictureBox_Entry.Image.Save(ms, IngredientPic_PictureBox_Entry.Image.RawFormat)
-                blob = ms.GetBuffer()
+                blob = ms.ToArray()
                 ms.Close()
 
                 NewIngred_PicRow.Ingredient = cboMyIngredients.Text
@@ -168,7 +168,7 @@ ErrorHandler:
             Dim ms As New MemoryStream()
 
             IngredientPic_PictureBox_Entry.Image.Save(ms, IngredientPic_PictureBox_Entry.Image.RawFormat)
-            blob = ms.GetBuffer()
+            blob = ms.ToArray()
             ms.Close()
             UpdateRow.Ingredient_Pic = blob.ToArray
             Me.TblIngredient_PicTableAdapter.Update(UpdateRow)
@@ -191,7 +191,9 @@ ErrorHandler:
         If (OpenFileDialog2.ShowDialog = DialogResult.OK) Then
             ' FromFile keeps the file open until the image is disposed. A file that is not a
             ' readable image raises an error that the handler reports.
+            Dim oldImage As System.Drawing.Image = IngredientPic_PictureBox_Entry.Image
             IngredientPic_PictureBox_Entry.Image = Bitmap.FromFile(OpenFileDialog2.FileName)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
 
         ' This runs even when the dialog is cancelled.
