@@ -148,7 +148,9 @@ Partial Public Class frmMain
             With Me.RecipePic_PictureBox_View
                 ' Bytes that are not a readable image make FromStream raise an ArgumentException,
                 ' which goes to the handler. The picture box then keeps the image it had before.
+                Dim OldPic As Image = .Image
                 .Image = Image.FromStream(RecMStream)
+                If OldPic IsNot Nothing Then OldPic.Dispose()
                 .SizeMode = PictureBoxSizeMode.StretchImage
             End With
         End If
@@ -186,17 +188,19 @@ ErrorHandler:
     Private Sub butLoadPicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butLoadPicture.Click
         On Error GoTo ErrorHandler
 
-        ' Image.FromFile keeps the file locked until the Image is disposed. A file that is not a
-        ' valid image raises an OutOfMemoryException, which the handler reports.
+        ' The file is read into memory, so it is not kept locked. A file that is not a valid
+        ' image raises an ArgumentException, which the handler reports.
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             'Read the picture file into the entry picture box
-            Me.RecipePic_PictureBox_Entry.Image = Image.FromFile(OpenFileDialog1.FileName)
+            Dim OldPic As Image = Me.RecipePic_PictureBox_Entry.Image
+            Me.RecipePic_PictureBox_Entry.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
+            If OldPic IsNot Nothing Then OldPic.Dispose()
+            editChange = True
         End If
 
-        ' These two lines run whether or not a file was chosen, so a cancelled dialog still sets
-        ' editChange. An error while loading jumps past them, so editChange stays as it was.
+        ' This line runs whether or not a file was chosen. Only a loaded picture sets editChange,
+        ' and an error while loading jumps past it, so editChange stays as it was.
         Me.RecipePic_PictureBox_Entry.SizeMode = PictureBoxSizeMode.StretchImage
-        editChange = True
 
 ExitHere:
         Exit Sub
