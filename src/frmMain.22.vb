@@ -33,7 +33,7 @@ Partial Public Class frmMain
             ' outside an edit. It always reads the first row of qryRecipeView, not the binding
             ' source's position. The Count guard only checks that the binding source holds
             ' records.
-            cboQty8.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_8")
+            cboQty8.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_8").ToString()
         End If
 
 Exit_cboQty8_Leave:
@@ -65,7 +65,7 @@ Err_cboQty8_Leave:
             MsgBox("Please enter a numeric value or select/enter proper format of" + vbCrLf + "fraction quantity in ""Qty"" box.", vbInformation, recipetogoMsgBox)
             cboQty9.Focus()
         ElseIf (editChange = False) And (TblRecipesBindingSource.Count > 0) Then
-            cboQty9.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_9")
+            cboQty9.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_9").ToString()
         End If
 
 Exit_cboQty9_Leave:
@@ -95,7 +95,7 @@ Err_cboQty9_Leave:
             MsgBox("Please enter a numeric value or select/enter proper format of" + vbCrLf + "fraction quantity in ""Qty"" box.", vbInformation, recipetogoMsgBox)
             cboQty10.Focus()
         ElseIf (editChange = False) And (TblRecipesBindingSource.Count > 0) Then
-            cboQty10.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_10")
+            cboQty10.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_10").ToString()
         End If
 
 Exit_cboQty10_Leave:
@@ -125,7 +125,7 @@ Err_cboQty10_Leave:
             MsgBox("Please enter a numeric value or select/enter proper format of" + vbCrLf + "fraction quantity in ""Qty"" box.", vbInformation, recipetogoMsgBox)
             cboQty11.Focus()
         ElseIf (editChange = False) And (TblRecipesBindingSource.Count > 0) Then
-            cboQty11.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_11")
+            cboQty11.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_11").ToString()
         End If
 
 Exit_cboQty11_Leave:
@@ -155,7 +155,7 @@ Err_cboQty11_Leave:
             MsgBox("Please enter a numeric value or select/enter proper format of" + vbCrLf + "fraction quantity in ""Qty"" box.", vbInformation, recipetogoMsgBox)
             cboQty12.Focus()
         ElseIf (editChange = False) And (TblRecipesBindingSource.Count > 0) Then
-            cboQty12.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_12")
+            cboQty12.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_12").ToString()
         End If
 
 Exit_cboQty12_Leave:
@@ -185,7 +185,7 @@ Err_cboQty12_Leave:
             MsgBox("Please enter a numeric value or select/enter proper format of" + vbCrLf + "fraction quantity in ""Qty"" box.", vbInformation, recipetogoMsgBox)
             cboQty13.Focus()
         ElseIf (editChange = False) And (TblRecipesBindingSource.Count > 0) Then
-            cboQty13.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_13")
+            cboQty13.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_13").ToString()
         End If
 
 Exit_cboQty13_Leave:
@@ -215,7 +215,7 @@ Err_cboQty13_Leave:
             MsgBox("Please enter a numeric value or select/enter proper format of" + vbCrLf + "fraction quantity in ""Qty"" box.", vbInformation, recipetogoMsgBox)
             cboQty14.Focus()
         ElseIf (editChange = False) And (TblRecipesBindingSource.Count > 0) Then
-            cboQty14.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_14")
+            cboQty14.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_14").ToString()
         End If
 
 Exit_cboQty14_Leave:
@@ -245,7 +245,7 @@ Err_cboQty14_Leave:
             MsgBox("Please enter a numeric value or select/enter proper format of" + vbCrLf + "fraction quantity in ""Qty"" box.", vbInformation, recipetogoMsgBox)
             cboQty15.Focus()
         ElseIf (editChange = False) And (TblRecipesBindingSource.Count > 0) Then
-            cboQty15.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_15")
+            cboQty15.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_15").ToString()
         End If
 
 Exit_cboQty15_Leave:
@@ -275,7 +275,7 @@ Err_cboQty15_Leave:
             MsgBox("Please enter a numeric value or select/enter proper format of" + vbCrLf + "fraction quantity in ""Qty"" box.", vbInformation, recipetogoMsgBox)
             cboQty16.Focus()
         ElseIf (editChange = False) And (TblRecipesBindingSource.Count > 0) Then
-            cboQty16.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_16")
+            cboQty16.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_16").ToString()
         End If
 
 Exit_cboQty16_Leave:
@@ -305,7 +305,7 @@ Err_cboQty16_Leave:
             MsgBox("Please enter a numeric value or select/enter proper format of" + vbCrLf + "fraction quantity in ""Qty"" box.", vbInformation, recipetogoMsgBox)
             cboQty17.Focus()
         ElseIf (editChange = False) And (TblRecipesBindingSource.Count > 0) Then
-            cboQty17.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_17")
+            cboQty17.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_17").ToString()
         End If
 
 Exit_cboQty17_Leave:
@@ -335,7 +335,7 @@ Err_cboQty17_Leave:
             MsgBox("Please enter a numeric value or select/enter proper format of" + vbCrLf + "fraction quantity in ""Qty"" box.", vbInformation, recipetogoMsgBox)
             cboQty18.Focus()
         ElseIf (editChange = False) And (TblRecipesBindingSource.Count > 0) Then
-            cboQty18.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_18")
+            cboQty18.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_18").ToString()
         End If
 
 Exit_cboQty18_Leave:
@@ -365,7 +365,7 @@ Err_cboQty18_Leave:
             MsgBox("Please enter a numeric value or select/enter proper format of" + vbCrLf + "fraction quantity in ""Qty"" box.", vbInformation, recipetogoMsgBox)
             cboQty19.Focus()
         ElseIf (editChange = False) And (TblRecipesBindingSource.Count > 0) Then
-            cboQty19.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_19")
+            cboQty19.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_19").ToString()
         End If
 
 Exit_cboQty19_Leave:
@@ -395,7 +395,7 @@ Err_cboQty19_Leave:
             MsgBox("Please enter a numeric value or select/enter proper format of" + vbCrLf + "fraction quantity in ""Qty"" box.", vbInformation, recipetogoMsgBox)
             cboQty20.Focus()
         ElseIf (editChange = False) And (TblRecipesBindingSource.Count > 0) Then
-            cboQty20.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_20")
+            cboQty20.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_20").ToString()
         End If
 
 Exit_cboQty20_Leave:
@@ -425,7 +425,7 @@ Err_cboQty20_Leave:
             MsgBox("Please enter a numeric value or select/enter proper format of" + vbCrLf + "fraction quantity in ""Qty"" box.", vbInformation, recipetogoMsgBox)
             cboQty21.Focus()
         ElseIf (editChange = False) And (TblRecipesBindingSource.Count > 0) Then
-            cboQty21.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_21")
+            cboQty21.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_21").ToString()
         End If
 
 Exit_cboQty21_Leave:
@@ -455,7 +455,7 @@ Err_cboQty21_Leave:
             MsgBox("Please enter a numeric value or select/enter proper format of" + vbCrLf + "fraction quantity in ""Qty"" box.", vbInformation, recipetogoMsgBox)
             cboQty22.Focus()
         ElseIf (editChange = False) And (TblRecipesBindingSource.Count > 0) Then
-            cboQty22.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_22")
+            cboQty22.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_22").ToString()
         End If
 
 Exit_cboQty22_Leave:
