@@ -6,7 +6,7 @@ Partial Public Class frmMain
     ''' edits to an existing recipe (newRecSave False) and the second covers unsaved input for a new
     ''' one (newRecSave True). Neither check changes newRecSave, so at most one question is shown.
     ''' Setting e.Cancel to True keeps the window open. Any runtime error jumps to Err1, which shows
-    ''' the error text and leaves; the window then closes unless e.Cancel was already set.
+    ''' the error text, keeps the window open and leaves.
     ''' </summary>
     Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         'Dim necessary variables
@@ -15,7 +15,10 @@ Partial Public Class frmMain
         Dim prompt1 As Integer
 
         'Keep a track of available RECIPE_ID numbers. If new recipe record is added and saved, this id number will be assigned to it.
-        Dim myRecID As Integer = RecipeList_BindingSource.Count + 1
+        Dim myRecID As Integer = 1
+        For Each idRow As System.Data.DataRow In RecipeToGoDataSet.tblRTG_RECIPE_MAIN.Rows
+            If idRow.RowState <> System.Data.DataRowState.Deleted AndAlso CInt(idRow("RECIPE_ID")) >= myRecID Then myRecID = CInt(idRow("RECIPE_ID")) + 1
+        Next
 
         Dim rowRef As RecipeToGoDataSet.tblRTG_RECIPE_MAINRow
 
@@ -24,7 +27,7 @@ Partial Public Class frmMain
             ' The question has only Yes and No buttons, so the answer alone cannot stop the close.
             ' Only a check below that sets e.Cancel keeps the window open.
             prompt1 = MsgBox("Do you want to save changes?", _
-                        MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, recipetogoMsgBox)
+                        MsgBoxStyle.YesNo Or MsgBoxStyle.Question, recipetogoMsgBox)
             If (prompt1 = MsgBoxResult.Yes) Then
 
                 'Validate fraction quantity in quantity combo boxes.
@@ -117,6 +120,7 @@ Partial Public Class frmMain
                     cboQty22.Focus()
                     e.Cancel = True
                 End If
+                If e.Cancel Then Exit Sub
 
                 'Assign variables equal to the values in the existing record to run calculation with qty text box values to provide new values if
                 'servings entry has been changed.'
@@ -154,8 +158,8 @@ Partial Public Class frmMain
                 ' raises an error that Err1 reports.
                 rowRef = RecipeToGoDataSet.tblRTG_RECIPE_MAIN.FindByRECIPE_ID(txtRecipeID.Text)
                 ' Scaling starts from the amounts and servings last saved in the row, not from
-                ' what the boxes show now. For every box that is filled, its contents are replaced
-                ' by the saved amount rescaled to the new servings count.
+                ' what the boxes show now. When the servings count has changed, every box that is
+                ' filled has its contents replaced by the saved amount rescaled to the new count.
                 currentServes = rowRef.SERVES
                 newQty1 = rowRef.QTY_1
                 newQty2 = rowRef.QTY_2
@@ -180,7 +184,7 @@ Partial Public Class frmMain
                 newQty21 = rowRef.QTY_21
                 newQty22 = rowRef.QTY_22
                 'Adjust quantity values based on change in servings.
-                If txtServes_Entry.Text <> "" Then
+                If txtServes_Entry.Text <> "" AndAlso CDbl(txtServes_Entry.Text) <> currentServes Then
 
                     ''Test for empty string before trying to convert to decimal number. If cboQty.Text is assigned an empty string
                     ''you will receive an error.
@@ -382,7 +386,7 @@ Partial Public Class frmMain
                     ' Saving with RawFormat writes the picture in the same image format it was
                     ' loaded in, so the stored bytes keep that format.
                     RecipePic_PictureBox_Entry.Image.Save(myStream2, RecipePic_PictureBox_Entry.Image.RawFormat)
-                    myArr = myStream2.GetBuffer
+                    myArr = myStream2.ToArray
                     myStream2.Close()
 
                     With rowRef
@@ -503,7 +507,7 @@ Partial Public Class frmMain
             ' Reached only for a new recipe with unsaved input. The first check never applies to
             ' the same state, so the user never sees both questions.
             prompt1 = MsgBox("Do you want to save as new recipe?", _
-                        MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, recipetogoMsgBox)
+                        MsgBoxStyle.YesNo Or MsgBoxStyle.Question, recipetogoMsgBox)
             If prompt1 = MsgBoxResult.Yes Then
                 Dim i As Integer = 0
                 'Validate no dupliate recipe title.
@@ -610,6 +614,7 @@ Partial Public Class frmMain
                     cboQty22.Focus()
                     e.Cancel = True
                 End If
+                If e.Cancel Then Exit Sub
                 ' The required fields are checked in the order title, category, type, servings.
                 ' The first empty one gets focus, the close is cancelled and nothing is saved.
                 If txtRecipe_Title_Entry.Text = "" Then
@@ -773,7 +778,7 @@ Partial Public Class frmMain
                     Dim myArr() As Byte
                     Dim myStream2 As New IO.MemoryStream
                     RecipePic_PictureBox_Entry.Image.Save(myStream2, RecipePic_PictureBox_Entry.Image.RawFormat)
-                    myArr = myStream2.GetBuffer
+                    myArr = myStream2.ToArray
                     myStream2.Close()
 
                     'Save values from GUI to the new record.
@@ -906,8 +911,9 @@ Exit1:
 Err1:
 
         MsgBox(Err.Description)
+        e.Cancel = True
         ' Resume Exit1 clears the error state before leaving, so no error escapes this handler.
-        ' The close then goes on unless e.Cancel is True.
+        ' The close is cancelled so the unsaved edits stay on screen.
         Resume Exit1
 
 
