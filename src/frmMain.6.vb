@@ -252,6 +252,9 @@ ErrorHandler:
         e.HasMorePages = False
 
 ExitHandler:
+        If FontBold IsNot Nothing Then FontBold.Dispose()
+        If FontP IsNot Nothing Then FontP.Dispose()
+        If sformat IsNot Nothing Then sformat.Dispose()
         Exit Sub
 
 ErrorHandler:
