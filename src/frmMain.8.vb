@@ -232,10 +232,9 @@ ErrHandler:
             If box.CanUndo Then box.Undo()
         End If
 
-        ' The Redo menu's enabled state always follows txtRecipe_Title_Entry.CanUndo, whichever
-        ' box was just acted on, so after undoing in another box this can still disable or enable
-        ' Redo for all boxes.
-        Redo_EditMenu.Enabled = txtRecipe_Title_Entry.CanUndo
+        ' The Redo menu stays enabled for all boxes, since the checks above already skip a box
+        ' that has nothing to redo.
+        Redo_EditMenu.Enabled = True
 
 ExitHandler:
 
