@@ -330,9 +330,9 @@ Err_txtServes_Entry_Leave:
             ' the stored QTY_1. This includes a value written by the Serves rescale. The step is
             ' skipped when the binding source holds no records.
             If editChange = False And TblRecipesBindingSource.Count > 0 Then
-                ' The stored value comes from the first row of qryRecipeView. If that column holds
-                ' DBNull, converting it for Text raises an error that the handler reports.
-                cboQty1.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_1")
+                ' The stored value comes from the first row of qryRecipeView; DBNull gives an empty
+                ' box.
+                cboQty1.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_1").ToString()
             End If
         End If
 Exit_Leave:
@@ -358,7 +358,7 @@ Err_Leave:
             cboQty2.Focus()
         Else
             If editChange = False And TblRecipesBindingSource.Count > 0 Then
-                cboQty2.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_2")
+                cboQty2.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_2").ToString()
             End If
         End If
 Exit_Leave:
@@ -378,7 +378,7 @@ Err_Leave:
             cboQty3.Focus()
         Else
             If editChange = False And TblRecipesBindingSource.Count > 0 Then
-                cboQty3.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_3")
+                cboQty3.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_3").ToString()
             End If
         End If
 Exit_Leave:
@@ -398,7 +398,7 @@ Err_Leave:
             cboQty4.Focus()
         Else
             If editChange = False And TblRecipesBindingSource.Count > 0 Then
-                cboQty4.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_4")
+                cboQty4.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_4").ToString()
             End If
         End If
 Exit_Leave:
@@ -418,7 +418,7 @@ Err_Leave:
             cboQty5.Focus()
         Else
             If editChange = False And TblRecipesBindingSource.Count > 0 Then
-                cboQty5.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_5")
+                cboQty5.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_5").ToString()
             End If
         End If
 Exit_Leave:
@@ -438,7 +438,7 @@ Err_Leave:
             cboQty6.Focus()
         Else
             If editChange = False And TblRecipesBindingSource.Count > 0 Then
-                cboQty6.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_6")
+                cboQty6.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_6").ToString()
             End If
         End If
 Exit_Leave:
@@ -458,7 +458,7 @@ Err_Leave:
             cboQty7.Focus()
         Else
             If editChange = False And TblRecipesBindingSource.Count > 0 Then
-                cboQty7.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_7")
+                cboQty7.Text = RecipeToGoDataSet.qryRecipeView.Rows(0).Item("QTY_7").ToString()
             End If
         End If
 Exit_Leave:
