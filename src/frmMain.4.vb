@@ -355,7 +355,7 @@ Partial Public Class frmMain
                 ' to a fixed format.
                 RecipePic_PictureBox_Entry.Image.Save(strmBLOB, _
                                                       RecipePic_PictureBox_Entry.Image.RawFormat)
-                bytBLOB = strmBLOB.GetBuffer()
+                bytBLOB = strmBLOB.ToArray()
                 strmBLOB.Close()
 
                 'Resume update with array added.
@@ -651,7 +651,7 @@ Partial Public Class frmMain
                 Dim strmBLOB As New System.IO.MemoryStream()
                 RecipePic_PictureBox_Entry.Image.Save(strmBLOB, _
                                                       RecipePic_PictureBox_Entry.Image.RawFormat)
-                bytBLOB = strmBLOB.GetBuffer()
+                bytBLOB = strmBLOB.ToArray()
                 strmBLOB.Close()
 
                 'Resumes saving new recipe with image in classic byte array format
