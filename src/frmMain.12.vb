@@ -366,7 +366,7 @@ ErrorHandler:
             'Delete Record
             QryRecipeViewTableAdapter.Fill(Me.RecipeToGoDataSet.qryRecipeView, Me.DataGridView_RecipeList.CurrentRow.Cells(1).Value)
             strRecipe = DataGridView_RecipeList.CurrentRow.Cells(1).Value
-            intresponse = MsgBox("Are you sure you want to delete recipe '" & strRecipe & "'?" & vbNewLine & " Once deleted you cannot undo.", vbCritical + vbYesNo + vbQuestion, recipetogoMsgBox)
+            intresponse = MsgBox("Are you sure you want to delete recipe '" & strRecipe & "'?" & vbNewLine & " Once deleted you cannot undo.", vbYesNo + vbQuestion, recipetogoMsgBox)
 
             ' 6 is the value MsgBox returns for Yes.
             If intresponse = 6 Then 'Response was yes, delete record
@@ -396,7 +396,7 @@ ErrorHandler:
         If TabControl1.SelectedTab Is TabRecipeView Then
             strRecipe = Me.RecipeToGoDataSet.qryRecipeView.Rows.Item(0).Item("RECIPE_TITLE")
 
-            intresponse = MsgBox("Are you sure you want to delete recipe '" & strRecipe & "' Once deleted you cannot undo.", vbCritical + vbYesNo + vbQuestion, recipetogoMsgBox)
+            intresponse = MsgBox("Are you sure you want to delete recipe '" & strRecipe & "' Once deleted you cannot undo.", vbYesNo + vbQuestion, recipetogoMsgBox)
 
             If intresponse = 6 Then 'Response was yes, delete record
                 myrow0.Delete()
@@ -415,7 +415,7 @@ ErrorHandler:
         If TabControl1.SelectedTab Is TabRecipeEntry Then
             strRecipe = Me.RecipeToGoDataSet.qryRecipeView.Rows.Item(0).Item("RECIPE_TITLE")
 
-            intresponse = MsgBox("Are you sure you want to delete recipe '" & strRecipe & "' Once deleted you cannot undo.", vbCritical + vbYesNo + vbQuestion, recipetogoMsgBox)
+            intresponse = MsgBox("Are you sure you want to delete recipe '" & strRecipe & "' Once deleted you cannot undo.", vbYesNo + vbQuestion, recipetogoMsgBox)
 
             If intresponse = 6 Then 'Response was yes, delete record
                 myrow0.Delete()
