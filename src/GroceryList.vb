@@ -33,7 +33,7 @@ ERR_SYS_ERRORS:
         MsgBox(Err.Description)
         Resume EXIT_SUB
     End Sub
-    Private Function EscapeLikeWildcards(ByVal value As String) As String
+    Friend Shared Function EscapeLikeWildcards(ByVal value As String) As String
         Dim sb As New System.Text.StringBuilder
         For Each c As Char In value
             Select Case c

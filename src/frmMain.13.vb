@@ -16,14 +16,14 @@ Partial Public Class frmMain
         ' spaces stay part of the match.
         Dim SeekTitle As String = CType(sender, ToolStripTextBox).Text.TrimStart
 
-        ' The filter is assigned only when this test passes; nothing in this method clears a
-        ' filter set earlier.
-        If SeekTitle IsNot String.Empty Then
+        ' Empty search text clears the filter.
+        If SeekTitle <> String.Empty Then
             ' DataSource is late bound, so it must be an object with a Filter property. Quotes are
             ' doubled so a title keeps its apostrophe as a literal, and the trailing % makes this
             ' a prefix match. For example, typing Mom's gives RECIPE_TITLE like 'Mom''s%'.
-            DataGridView_RecipeList.DataSource.Filter = "RECIPE_TITLE like '" + SeekTitle.Replace("'", "''") + "%'"
-
+            DataGridView_RecipeList.DataSource.Filter = "RECIPE_TITLE like '" + GroceryList.EscapeLikeWildcards(SeekTitle).Replace("'", "''") + "%'"
+        Else
+            DataGridView_RecipeList.DataSource.Filter = String.Empty
         End If
 ' Once the message has been shown the handler returns; the grid keeps its last filter.
 ExitHandler:
