@@ -28,6 +28,8 @@ Public Class BrowseTests
         Dim title As String = Harness.Unique("Zucchini Bread")
         Harness.StoreRecipe(title, "General", "Bread", False, "zucchini")
         Harness.StoreRecipe(Harness.Unique("Apple Pie"), "General", "Dessert", False, "apple")
+        Dim rye As String = Harness.Unique("100% Rye [Sour]*")
+        Harness.StoreRecipe(rye, "General", "Bread", False, "rye")
         Dim f As frmMain = Harness.ShowMain()
         f.AllRecipes_ToolStripMenuItem3.PerformClick()
         Dim n As Integer = f.DataGridView_RecipeList.Rows.Count
@@ -46,9 +48,16 @@ Public Class BrowseTests
         f.txtCurrentRecord_TabRecipeList.Text = CStr(n)
         Harness.Raise(f.txtCurrentRecord_TabRecipeList, "OnLeave", EventArgs.Empty)
         Assert.AreEqual(n - 1, f.DataGridView_RecipeList.CurrentRow.Index)
+        f.txtCurrentRecord_TabRecipeList.Text = "1"
+        Harness.Raise(f.txtCurrentRecord_TabRecipeList, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Assert.AreEqual(0, f.DataGridView_RecipeList.CurrentRow.Index)
 
         f.txtSeekRecipe_TabRecipeList.Text = title.Substring(0, 20)
         CollectionAssert.AreEqual({title}, GridTitles(f))
+        f.txtSeekRecipe_TabRecipeList.Text = rye.Substring(0, 17)
+        CollectionAssert.AreEqual({rye}, GridTitles(f))
+        f.txtSeekRecipe_TabRecipeList.Text = ""
+        Assert.AreEqual(n, GridTitles(f).Count)
         Assert.IsEmpty(Harness.Messages)
     End Sub
 

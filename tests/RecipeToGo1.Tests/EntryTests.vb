@@ -165,8 +165,15 @@ Public Class EntryTests
     <Test>
     Public Sub DeleteRemovesTheViewedRecipeOnlyAfterYes()
         Dim title As String = Harness.Unique("Bean Stew")
+        Dim listed As String = Harness.Unique("Pea Stew")
         Harness.StoreRecipe(title, "General", "Main Course", False, "bean")
+        Harness.StoreRecipe(listed, "General", "Main Course", False, "pea")
         Dim f As frmMain = Harness.ShowMain()
+        f.AllRecipes_ToolStripMenuItem3.PerformClick()
+        f.DataGridView_RecipeList.CurrentCell = f.DataGridView_RecipeList.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = listed).Cells(1)
+        Harness.Answers.Enqueue(MsgBoxResult.Yes)
+        f.Delete_EditMenu.PerformClick()
+        Assert.IsNull(Stored(listed))
         View(f, title)
         Harness.Answers.Enqueue(MsgBoxResult.No)
         Click(f.Delete_Toolbar_Button)
@@ -207,10 +214,17 @@ Public Class EntryTests
         View(f, title)
         f.EditRecipeToolStripMenuItem.PerformClick()
         Type(f.txtPrep_Time_Entry, "1 hour")
+        Type(f.cboQty1, "x")
+        Harness.Answers.Enqueue(MsgBoxResult.Yes)
+        f.Close()
+        Assert.IsTrue(f.Visible)
+        Assert.AreEqual("2", Stored(title)!QTY_1)
+        Type(f.cboQty1, "5")
         Harness.Answers.Enqueue(MsgBoxResult.Yes)
         f.Close()
         Assert.That(Harness.Messages, Has.Member("RecipeToGo1|Do you want to save changes?"))
         Assert.AreEqual("1 hour", Stored(title)!EST_TIME)
+        Assert.AreEqual("5", Stored(title)!QTY_1)
     End Sub
 
     <Test>

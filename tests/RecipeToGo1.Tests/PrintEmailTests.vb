@@ -179,7 +179,7 @@ Public Class PrintEmailTests
     Public Sub GroceryListOfTwoRecipesIsPrintedAndEmailed()
         Dim soup As String = "Bean Soup " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim salad As String = "Egg Salad " & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Dim other As String = "Rice " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim other As String = "Rice 100% [Brown]* " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Harness.StoreRecipe(soup, "Mexican", "Soup", False, "black beans", "onion")
         Harness.StoreRecipe(salad, "French", "Salad", False, "eggs")
         Harness.StoreRecipe(other, "Oriental", "Side Dish", False, "rice")
@@ -187,6 +187,9 @@ Public Class PrintEmailTests
         f.GroceryList_FileMenu.PerformClick()
         Harness.Pump()
         Dim g As GroceryList = Global.RecipeToGo1.My.MyProject.Forms.GroceryList
+        g.txtSeekRecipe_TabRecipeList.Text = other
+        Assert.AreEqual(1, g.TblRTGRECIPEMAINBindingSource.Count)
+        g.txtSeekRecipe_TabRecipeList.Text = ""
         For Each title As String In {soup, other, salad, soup}
             ClickCell(g.DataGridView_RecipeList, title, 5)
         Next
