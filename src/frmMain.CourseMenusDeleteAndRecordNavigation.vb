@@ -368,8 +368,7 @@ ErrorHandler:
             strRecipe = DataGridView_RecipeList.CurrentRow.Cells(1).Value
             intresponse = MsgBox("Are you sure you want to delete recipe '" & strRecipe & "'?" & vbNewLine & " Once deleted you cannot undo.", vbYesNo + vbQuestion, recipetogoMsgBox)
 
-            ' 6 is the value MsgBox returns for Yes.
-            If intresponse = 6 Then 'Response was yes, delete record
+            If intresponse = vbYes Then 'Response was yes, delete record
 
                 ' Delete only marks the row as deleted. Update then sends the DELETE for just this
                 ' row, so the two calls must stay in this order.
@@ -398,7 +397,7 @@ ErrorHandler:
 
             intresponse = MsgBox("Are you sure you want to delete recipe '" & strRecipe & "' Once deleted you cannot undo.", vbYesNo + vbQuestion, recipetogoMsgBox)
 
-            If intresponse = 6 Then 'Response was yes, delete record
+            If intresponse = vbYes Then 'Response was yes, delete record
                 myrow0.Delete()
                 Me.TblRTG_RECIPE_MAINTableAdapter.Update(myrow0)
                 QryRecipeCategoryTypeTableAdapter.Fill(Me.RecipeToGoDataSet.qryRecipeCategoryType, modRecipeCategory, modRecipeType)
@@ -417,7 +416,7 @@ ErrorHandler:
 
             intresponse = MsgBox("Are you sure you want to delete recipe '" & strRecipe & "' Once deleted you cannot undo.", vbYesNo + vbQuestion, recipetogoMsgBox)
 
-            If intresponse = 6 Then 'Response was yes, delete record
+            If intresponse = vbYes Then 'Response was yes, delete record
                 myrow0.Delete()
                 Me.TblRTG_RECIPE_MAINTableAdapter.Update(myrow0)
                 QryRecipeCategoryTypeTableAdapter.Fill(Me.RecipeToGoDataSet.qryRecipeCategoryType, modRecipeCategory, modRecipeType)

@@ -43,7 +43,7 @@ Partial Public Class frmMain
             ' Only a non-empty quantity that IsNumeric rejects reaches this point. An empty box
             ' passes. The checks run in order from box 1 to box 22, and only the first failing box
             ' is reported and focused.
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty1.Focus()
             Exit Sub
@@ -52,7 +52,7 @@ Partial Public Class frmMain
         ' This check is identical to the one for box 1. Any change to the rule or message must be
         ' repeated for all 22 boxes.
         If cboQty2.Text <> vbNullString And Not (IsNumeric(cboQty2.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty2.Focus()
             Exit Sub
@@ -60,7 +60,7 @@ Partial Public Class frmMain
 
 
         If cboQty3.Text <> vbNullString And Not (IsNumeric(cboQty3.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty3.Focus()
             Exit Sub
@@ -68,7 +68,7 @@ Partial Public Class frmMain
 
 
         If cboQty4.Text <> vbNullString And Not (IsNumeric(cboQty4.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty4.Focus()
             Exit Sub
@@ -76,7 +76,7 @@ Partial Public Class frmMain
 
 
         If cboQty5.Text <> vbNullString And Not (IsNumeric(cboQty5.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty5.Focus()
             Exit Sub
@@ -84,7 +84,7 @@ Partial Public Class frmMain
 
 
         If cboQty6.Text <> vbNullString And Not (IsNumeric(cboQty6.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty6.Focus()
             Exit Sub
@@ -92,7 +92,7 @@ Partial Public Class frmMain
 
 
         If cboQty7.Text <> vbNullString And Not (IsNumeric(cboQty7.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty7.Focus()
             Exit Sub
@@ -100,7 +100,7 @@ Partial Public Class frmMain
 
 
         If cboQty8.Text <> vbNullString And Not (IsNumeric(cboQty8.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty8.Focus()
             Exit Sub
@@ -108,7 +108,7 @@ Partial Public Class frmMain
 
 
         If cboQty9.Text <> vbNullString And Not (IsNumeric(cboQty9.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty9.Focus()
             Exit Sub
@@ -116,7 +116,7 @@ Partial Public Class frmMain
 
 
         If cboQty10.Text <> vbNullString And Not (IsNumeric(cboQty10.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty10.Focus()
             Exit Sub
@@ -124,7 +124,7 @@ Partial Public Class frmMain
 
 
         If cboQty11.Text <> vbNullString And Not (IsNumeric(cboQty11.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty11.Focus()
             Exit Sub
@@ -132,7 +132,7 @@ Partial Public Class frmMain
 
 
         If cboQty12.Text <> vbNullString And Not (IsNumeric(cboQty12.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty12.Focus()
             Exit Sub
@@ -140,7 +140,7 @@ Partial Public Class frmMain
 
 
         If cboQty13.Text <> vbNullString And Not (IsNumeric(cboQty13.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty13.Focus()
             Exit Sub
@@ -148,7 +148,7 @@ Partial Public Class frmMain
 
 
         If cboQty14.Text <> vbNullString And Not (IsNumeric(cboQty14.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty14.Focus()
             Exit Sub
@@ -156,7 +156,7 @@ Partial Public Class frmMain
 
 
         If cboQty15.Text <> vbNullString And Not (IsNumeric(cboQty15.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty15.Focus()
             Exit Sub
@@ -164,7 +164,7 @@ Partial Public Class frmMain
 
 
         If cboQty16.Text <> vbNullString And Not (IsNumeric(cboQty16.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty16.Focus()
             Exit Sub
@@ -172,7 +172,7 @@ Partial Public Class frmMain
 
 
         If cboQty17.Text <> vbNullString And Not (IsNumeric(cboQty17.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty17.Focus()
             Exit Sub
@@ -180,7 +180,7 @@ Partial Public Class frmMain
 
 
         If cboQty18.Text <> vbNullString And Not (IsNumeric(cboQty18.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty18.Focus()
             Exit Sub
@@ -188,7 +188,7 @@ Partial Public Class frmMain
 
 
         If cboQty19.Text <> vbNullString And Not (IsNumeric(cboQty19.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty19.Focus()
             Exit Sub
@@ -196,7 +196,7 @@ Partial Public Class frmMain
 
 
         If cboQty20.Text <> vbNullString And Not (IsNumeric(cboQty20.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty20.Focus()
             Exit Sub
@@ -204,7 +204,7 @@ Partial Public Class frmMain
 
 
         If cboQty21.Text <> vbNullString And Not (IsNumeric(cboQty21.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty21.Focus()
             Exit Sub
@@ -212,7 +212,7 @@ Partial Public Class frmMain
 
 
         If cboQty22.Text <> vbNullString And Not (IsNumeric(cboQty22.Text)) Then
-            MsgBox("Please enter a numeric value or select/enter proper format of" & Chr(13) & Chr(10) & _
+            MsgBox("Please enter a numeric value or select/enter proper format of" & vbCrLf & _
                    "fraction quantity in ""Qty"" box.", MsgBoxStyle.Information, recipetogoMsgBox)
             cboQty22.Focus()
             Exit Sub
@@ -482,7 +482,7 @@ Partial Public Class frmMain
                 ' matches an existing title exactly.
                 If (Me.RecipeToGoDataSet.tblRTG_RECIPE_MAIN.Rows(intRecord).Item("RECIPE_TITLE")) _
                     = txtRecipe_Title_Entry.Text Then
-                    MsgBox("Recipe title already used." & Chr(13) & Chr(10) & _
+                    MsgBox("Recipe title already used." & vbCrLf & _
                            "Please assign a unique recipe title.", MsgBoxStyle.Exclamation, recipetogoMsgBox)
                     ' This exit comes before any row is created or added, so a rejected title
                     ' leaves the table unchanged.
