@@ -13,7 +13,7 @@ Partial Public Class frmMain
         'Code History--------------------------------------------------------------------------
         'Number     Date         What changed and why                               
         '                        User can change UOM's in List tab
-        '         3/22/2012      Should Process When User enters Tab               ICR 15
+        '         3/22/2012      Should Process When User enters Tab
         '****************************************************************************************
         On Error GoTo Err_TabUnitOfMeasureConv_Enter
 
