@@ -483,8 +483,8 @@ errHandler:
         'Check if there are any favourite recipes
         'Populate current favourite recipes list box
         Me.QryMyFavouriteRecipesTableAdapter.Fill(Me.RecipeToGoDataSet.qryMyFavouriteRecipes)
+        lstbox_MyFavouriteRecipes.Items.Clear()
         If RecipeToGoDataSet.qryMyFavouriteRecipes.Count > 0 Then
-            lstbox_MyFavouriteRecipes.Items.Clear()
             For i = 0 To RecipeToGoDataSet.qryMyFavouriteRecipes.Count - 1
                 lstbox_MyFavouriteRecipes.Items.Add(RecipeToGoDataSet.qryMyFavouriteRecipes.Rows(i)("RECIPE_TITLE"))
             Next

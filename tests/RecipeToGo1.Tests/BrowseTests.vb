@@ -155,6 +155,11 @@ Public Class BrowseTests
         Assert.AreSame(f.TabRecipeView, f.TabControl1.SelectedTab)
         Assert.AreEqual(title, f.lblRECIPE_TITLE_View.Text)
         Assert.IsEmpty(Harness.Messages)
+        ' Once no recipe is a favourite any more, the list shows none.
+        Harness.Execute("UPDATE tblRTG_RECIPE_MAIN SET FAVOURITE = 0")
+        f.TabControl1.SelectedTab = f.TabHome
+        Harness.Pump(50)
+        Assert.IsEmpty(f.lstbox_MyFavouriteRecipes.Items)
     End Sub
 
     <Test>
