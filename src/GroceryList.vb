@@ -1,6 +1,8 @@
 Imports System.Drawing.Printing
 Public Class GroceryList
     Dim recipetogoMsgBox As String = "Recipe To Go Message Box"
+    ' Lines of the grocery list already printed on the earlier pages of the print job under way.
+    Dim printedLines As Integer
     Private Sub GroceryList_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Any error shows its message and leaves the handler.
         On Error GoTo ERR_SYS_ERRORS
@@ -134,11 +136,15 @@ ERR_SYS_ERRORS:
         e.Graphics.DrawString("RTG © ", printFont, Brushes.Black, 775, 20)
         e.Graphics.DrawString("Grocery List", bigbFont, Brushes.Black, 375, 40)
         e.Graphics.DrawString("Ingredients/Qty", bFont, Brushes.Black, 25, 90)
-        ' The whole list is drawn in one call and no further page is requested, so lines past the
-        ' bottom edge are not printed.
-        e.Graphics.DrawString(Me.RtxtGroceryList.Text, printFont, Brushes.Black, 25, 100, StrFmt)
-        e.HasMorePages = False
+        ' Each page takes the lines that fit above the bottom margin, from where the last page
+        ' stopped; another page is asked for while lines are left.
+        Dim listLines() As String = Me.RtxtGroceryList.Lines
+        Dim pageLines As Integer = Math.Min(CInt(Int((e.MarginBounds.Bottom - 100) / printFont.GetHeight(e.Graphics))), listLines.Length - printedLines)
+        e.Graphics.DrawString(String.Join(vbCrLf, listLines, printedLines, pageLines), printFont, Brushes.Black, 25, 100, StrFmt)
+        printedLines += pageLines
+        e.HasMorePages = printedLines < listLines.Length
 EXIT_SUB:
+        If Not e.HasMorePages Then printedLines = 0
         If StrFmt IsNot Nothing Then StrFmt.Dispose()
         If bigbFont IsNot Nothing Then bigbFont.Dispose()
         If bFont IsNot Nothing Then bFont.Dispose()

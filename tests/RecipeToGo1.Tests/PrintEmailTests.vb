@@ -30,18 +30,19 @@ Public Class PrintEmailTests
 
     ''' <summary>Previews with the next print preview dialog closed once a page rendered; prints with
     ''' the print dialog accepted; returns the text of the PDF that the printer stand-in wrote.</summary>
-    Private Shared Function PreviewAndPrint(ByVal doc As Drawing.Printing.PrintDocument, ByVal preview As Action, ByVal print As Action, ByVal expected As String) As String
+    Private Shared Function PreviewAndPrint(ByVal doc As Drawing.Printing.PrintDocument, ByVal preview As Action, ByVal print As Action, ByVal expected As String,
+                                            Optional ByVal sheets As Integer = 1) As String
         Dim pages As Integer
         AddHandler doc.PrintPage, Sub() pages += 1
         Dim closePreview As Action(Of Form) = Nothing
         closePreview = Sub(d) If pages = 0 Then Harness.DialogAction = closePreview Else d.Close()
         Harness.DialogAction = closePreview
         preview()
-        Assert.AreEqual(1, pages, "preview rendered no page")
+        Assert.AreEqual(sheets, pages, "pages previewed")
         Dim since As Date = Now.AddSeconds(-1)
         Harness.DialogAction = Sub(d) d.AcceptButton.PerformClick()
         print()
-        Assert.AreEqual(2, pages, "nothing printed")
+        Assert.AreEqual(2 * sheets, pages, "pages printed")
         Dim dir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         For i As Integer = 1 To 300
             For Each pdf As String In If(Directory.Exists(dir), Directory.GetFiles(dir, "*.pdf"), {})
@@ -218,6 +219,11 @@ Public Class PrintEmailTests
         Dim m As MimeKit.MimeMessage = Received(subject)
         Assert.AreEqual({"shopper@example.org"}, m.To.Mailboxes.Select(Function(a) a.Address))
         StringAssert.Contains("black beans   1   cup" & vbCr & "<br/>onion   1   cup" & vbCr & "<br/>eggs   1   cup" & vbCr & "<br/>", m.HtmlBody)
+
+        ' A list longer than a page goes on over a second page.
+        g.RtxtGroceryList.Text = String.Join(vbNewLine, Enumerable.Range(1, 80).Select(Function(i) "salt " & i & "   1   cup"))
+        text = PreviewAndPrint(g.PrintDocument1, Sub() g.cmdPrintPreview.PerformClick(), Sub() g.cmdPrint.PerformClick(), "salt 80", 2)
+        StringAssert.Contains("salt 1 ", text)
     End Sub
 
     <Test>
