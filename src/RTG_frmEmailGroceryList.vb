@@ -80,7 +80,8 @@ Public Class RTG_frmEmailGroceryList
         With SmtpMail
             .Host = My.Settings.GroceryListSmtpHost
             .UseDefaultCredentials = False
-            .Credentials = New System.Net.NetworkCredential("SMTP_USER", "SMTP_PASSWORD")
+            .Credentials = New System.Net.NetworkCredential(My.Settings.GroceryListSmtpUser, My.Settings.GroceryListSmtpPassword)
+            .EnableSsl = My.Settings.SmtpEnableSsl
             .Port = My.Settings.SmtpPort
             .Timeout = 30000
             .Send(myMailMessage)

@@ -98,7 +98,8 @@ Public Class frmEmailRecipe
         With ss
             .Host = My.Settings.RecipeSmtpHost
             .UseDefaultCredentials = False
-            .Credentials = New System.Net.NetworkCredential("YOUR_SMTP_USER", "YOUR_SMTP_PASSWORD")
+            .Credentials = New System.Net.NetworkCredential(My.Settings.RecipeSmtpUser, My.Settings.RecipeSmtpPassword)
+            .EnableSsl = My.Settings.SmtpEnableSsl
             .Port = My.Settings.SmtpPort 'Default port 25
             .Timeout = 30000
             .Send(m)

@@ -51,6 +51,7 @@ Public Class Harness
         settings("RecipeSmtpHost") = "127.0.0.1"
         settings("GroceryListSmtpHost") = "127.0.0.1"
         settings("SmtpPort") = Smtp.Configuration.Port
+        settings("SmtpEnableSsl") = False
         boxTimer.Start()
     End Sub
 

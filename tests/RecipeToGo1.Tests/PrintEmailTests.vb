@@ -68,6 +68,17 @@ Public Class PrintEmailTests
         Return Nothing
     End Function
 
+    ''' <summary>Sends again with TLS asked for: a server that offers none gets no message (and no password).</summary>
+    Private Shared Sub RefusedWithoutTls(ByVal subject As TextBox, ByVal send As Button, ByVal sent As String)
+        Harness.Messages.Clear()
+        Global.RecipeToGo1.My.MySettings.Default("SmtpEnableSsl") = True
+        subject.Text &= " again"
+        send.PerformClick()
+        Global.RecipeToGo1.My.MySettings.Default("SmtpEnableSsl") = False
+        Assert.That(Harness.Messages, Has.No.Member(Box & sent).And.Count.EqualTo(1))
+        Assert.IsNull(Received(subject.Text))
+    End Sub
+
     <Test>
     Public Sub PrintPreviewAndPrintTheViewedRecipe()
         Dim title As String = "Pea Soup " & Guid.NewGuid().ToString("N").Substring(0, 8)
@@ -101,6 +112,7 @@ Public Class PrintEmailTests
         StringAssert.StartsWith("Try this<br/>tonight<br/>", m.HtmlBody)
         StringAssert.Contains("<u>" & title & "</u>", m.HtmlBody)
         StringAssert.Contains("1 cup green peas", m.HtmlBody)
+        RefusedWithoutTls(mail.txtSubject, mail.cmdSend, "Recipe email sent.")
     End Sub
 
     <Test>
@@ -219,6 +231,7 @@ Public Class PrintEmailTests
         Dim m As MimeKit.MimeMessage = Received(subject)
         Assert.AreEqual({"shopper@example.org"}, m.To.Mailboxes.Select(Function(a) a.Address))
         StringAssert.Contains("black beans   1   cup" & vbCr & "<br/>onion   1   cup" & vbCr & "<br/>eggs   1   cup" & vbCr & "<br/>", m.HtmlBody)
+        RefusedWithoutTls(mail.txtSubject, mail.cmdSend, "Grocery list email sent.")
 
         ' A list longer than a page goes on over a second page.
         g.RtxtGroceryList.Text = String.Join(vbNewLine, Enumerable.Range(1, 80).Select(Function(i) "salt " & i & "   1   cup"))
